@@ -1,0 +1,49 @@
+Partial Class frmStatistiques
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents lblNbGagnant As System.Windows.Forms.Label
+    Friend WithEvents lblNbRembourse As System.Windows.Forms.Label
+    Friend WithEvents lblNbPerdant As System.Windows.Forms.Label
+    Friend WithEvents lblValeurGagnantToutesCategories As System.Windows.Forms.Label
+    Friend WithEvents lblValeurRembourseToutesCategories As System.Windows.Forms.Label
+    Friend WithEvents lblValeurPerdantToutesCategories As System.Windows.Forms.Label
+    Friend WithEvents tlpToutesCategories1 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents lblValeurNbPronostics As System.Windows.Forms.Label
+    Friend WithEvents lblNbPronostics As System.Windows.Forms.Label
+    Friend WithEvents lblToutesCategories As System.Windows.Forms.Label
+    Friend WithEvents pcbAdv As System.Windows.Forms.PictureBox
+    Friend WithEvents wbAds As System.Windows.Forms.WebBrowser
+    Friend WithEvents lblCoupeInter As Label
+    Friend WithEvents lblCoupeNat As Label
+    Friend WithEvents lblAmicaux As Label
+    Friend WithEvents lblHandball As Label
+    Friend WithEvents lblBasketball As Label
+    Friend WithEvents lblHockey As Label
+    Friend WithEvents lblFootball As Label
+    Friend WithEvents btnTelecharger As Button
+    Friend WithEvents cboTypePronostic As ComboBox
+    Friend WithEvents lblTypePronostic As Label
+    Friend WithEvents lblPeriode As Label
+    Friend WithEvents tmr As Timer
+    Friend WithEvents lblAll As Label
+    Friend WithEvents lblChargement As Label
+    Friend WithEvents dtpFin As DateTimePicker
+    Friend WithEvents lblAu As Label
+    Friend WithEvents lblDu As Label
+    Friend WithEvents dtpDebut As DateTimePicker
+    Friend WithEvents lblGagnantHorsDraw As Label
+    Friend WithEvents pnlChart As Panel
+    Friend WithEvents lklIci As LinkLabel
+    Friend WithEvents lblMsg1 As Label
+    Friend WithEvents lblMsg2 As Label
+    Friend WithEvents lblMsg3 As Label
+    Friend WithEvents btnFermerChart As Button
+    Friend WithEvents PictureBox1 As PictureBox
+    Friend WithEvents lblFR As Label
+    Friend WithEvents rbtFR As RadioButton
+    Friend WithEvents lblINT As Label
+    Friend WithEvents rbtINT As RadioButton
+    Friend WithEvents pnlTypePronostic As Panel
+    Friend WithEvents rbtDC As RadioButton
+    Friend WithEvents rbtDNB As RadioButton
+End Class

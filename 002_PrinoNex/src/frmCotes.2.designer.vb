@@ -1,0 +1,71 @@
+Partial Class frmCotes
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents dtpDateCotes As System.Windows.Forms.DateTimePicker
+    Friend WithEvents lblCotes As System.Windows.Forms.Label
+    Friend WithEvents btnExportExcel As System.Windows.Forms.Button
+
+    Friend WithEvents dgvTitles As System.Windows.Forms.DataGridView
+    Friend WithEvents btnHelp As System.Windows.Forms.Button
+
+    Friend WithEvents lblFootball As System.Windows.Forms.Label
+    Friend WithEvents lblHockey As System.Windows.Forms.Label
+    Friend WithEvents lblBasketball As System.Windows.Forms.Label
+    Friend WithEvents lblHandball As System.Windows.Forms.Label
+    Friend WithEvents cboChoixCotes As System.Windows.Forms.ComboBox
+    Friend WithEvents dgvCotes As System.Windows.Forms.DataGridView
+    Friend WithEvents btnFermer As System.Windows.Forms.Button
+    Friend WithEvents cboHoraire As System.Windows.Forms.ComboBox
+    Friend WithEvents lblChargement As System.Windows.Forms.Label
+    Friend WithEvents btnTelecharger As System.Windows.Forms.Button
+    Friend WithEvents pcbLogoGartatro As System.Windows.Forms.PictureBox
+    Friend WithEvents tmr As System.Windows.Forms.Timer
+    Friend WithEvents lblNbMatchs As System.Windows.Forms.Label
+    Friend WithEvents tmrSurebet As System.Windows.Forms.Timer
+    Friend WithEvents lbl01h As System.Windows.Forms.Label
+    Friend WithEvents lbl06h As System.Windows.Forms.Label
+    Friend WithEvents lbl12h As System.Windows.Forms.Label
+    Friend WithEvents lbl18h As System.Windows.Forms.Label
+    Friend WithEvents lbl00h As System.Windows.Forms.Label
+    Friend WithEvents rbtFR As System.Windows.Forms.RadioButton
+    Friend WithEvents rbtINT As System.Windows.Forms.RadioButton
+    Friend WithEvents lblRM As System.Windows.Forms.Label
+    Friend WithEvents bgw As System.ComponentModel.BackgroundWorker
+    Friend WithEvents tmrRM As System.Windows.Forms.Timer
+    Friend WithEvents lblTranche As System.Windows.Forms.Label
+    Friend WithEvents lblPrinoNex As System.Windows.Forms.Label
+    Friend WithEvents lblPariComposé As System.Windows.Forms.Label
+    Friend WithEvents lblDNBOwn As System.Windows.Forms.Label
+    Friend WithEvents lblDCOwn As System.Windows.Forms.Label
+    Friend WithEvents pnlFooter As System.Windows.Forms.Panel
+    Friend WithEvents lbl4 As System.Windows.Forms.Label
+    Friend WithEvents pcbAdv2 As System.Windows.Forms.PictureBox
+    Friend WithEvents pcbAdv1 As System.Windows.Forms.PictureBox
+    Friend WithEvents wbAds2 As System.Windows.Forms.WebBrowser
+    Friend WithEvents wbAds1 As System.Windows.Forms.WebBrowser
+    Friend WithEvents lblTitreAHA As System.Windows.Forms.Label
+    Friend WithEvents colSportJour As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents colHeure As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents colMatch As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents imgAO1 As System.Windows.Forms.DataGridViewImageColumn
+    Friend WithEvents colAO1 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents imgAOX As System.Windows.Forms.DataGridViewImageColumn
+    Friend WithEvents colAOX As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents imgAO2 As System.Windows.Forms.DataGridViewImageColumn
+    Friend WithEvents colAO2 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents colSepBO As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents imgBO1 As System.Windows.Forms.DataGridViewImageColumn
+    Friend WithEvents colBO1 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents imgBOX As System.Windows.Forms.DataGridViewImageColumn
+    Friend WithEvents colBOX As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents imgBO2 As System.Windows.Forms.DataGridViewImageColumn
+    Friend WithEvents colBO2 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents colSepAHA As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents imgAHA1 As System.Windows.Forms.DataGridViewImageColumn
+    Friend WithEvents colAHA1 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents imgAHA2 As System.Windows.Forms.DataGridViewImageColumn
+    Friend WithEvents colAHA2 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents colSepOU As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents imgO As System.Windows.Forms.DataGridViewImageColumn
+    Friend WithEvents colO As System.Windows.Forms.DataGridViewTextBoxColumn
+End Class
