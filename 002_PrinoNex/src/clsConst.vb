@@ -101,11 +101,23 @@ Public Class clsConst
             End Try
 
             'Affiche la page web de l'aide en ligne
-            Process.Start("http://help.example/help_bcp/help.htm?" + kwdArr(0) + ".html")
+            OpenUrl("http://help.example/help_bcp/help.htm?" + kwdArr(0) + ".html")
         Else
             'Affiche l'aide contextuelle du bcp
             Help.ShowHelp(parentForm, Application.UserAppDataPath + "\help.chm", HelpNavigator.KeywordIndex, kwdArr(1))
         End If
+    End Sub
+
+    ''' <summary>
+    ''' Opens an address in the browser. On Linux, Mono's Process.Start(url) throws a Win32Exception
+    ''' instead of handing the address to xdg-open, so there xdg-open is started by name.
+    ''' </summary>
+    Public Shared Sub OpenUrl(ByVal url As String)
+        Try
+            Process.Start(url)
+        Catch ex As System.ComponentModel.Win32Exception When Environment.OSVersion.Platform = PlatformID.Unix
+            Process.Start("xdg-open", """" & url & """")
+        End Try
     End Sub
 
     Public Shared Function getBmkLinks() As Hashtable
@@ -121,6 +133,7 @@ Public Class clsConst
 
             Dim xmlDoc As New XmlDocument
             xmlDoc.Load(New XmlTextReader(wRes.GetResponseStream) With {.XmlResolver = Nothing})
+            wRes.Close()
 
             For Each xdn As XmlNode In xmlDoc.DocumentElement.ChildNodes
                 Dim bkmCode As String = xdn.ChildNodes(0).InnerText.ToUpper

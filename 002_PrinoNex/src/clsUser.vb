@@ -46,7 +46,7 @@ Public Class clsUser
     Private Function toSHA1(ByVal Chaine As String) As String
 
         Dim bytesToHash As Byte()
-        Dim SHA As Security.Cryptography.SHA1 = Security.Cryptography.SHA1.Create
+        Dim SHA As System.Security.Cryptography.SHA1 = System.Security.Cryptography.SHA1.Create
         Dim MyStringBuilder As New Text.StringBuilder
 
         Try

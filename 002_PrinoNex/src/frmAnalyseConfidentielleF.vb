@@ -32,7 +32,7 @@ Public Class frmAnalyseConfidentielleF
     Private Sub LinkLabel1_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
 
         If Not Me.curUser.isProductSubscribed("ANLC", True, "") Then
-            Process.Start("http://" & Me.LinkLabel1.Text)
+            clsConst.OpenUrl("http://" & Me.LinkLabel1.Text)
             Exit Sub
         End If
 

@@ -227,6 +227,6 @@ Public Class frmCheck
     End Sub
 
     Private Sub lklAccess_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lklAccess.LinkClicked
-        Process.Start("http://www.arjel.fr")
+        clsConst.OpenUrl("http://www.arjel.fr")
     End Sub
 End Class

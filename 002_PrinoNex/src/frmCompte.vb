@@ -148,7 +148,7 @@ Public Class frmCompte
         e.Graphics.DrawImageUnscaled(New Bitmap(My.Resources.couple_sans_fond), pcbCouple.Left, pcbCouple.Top)
     End Sub
     Private Sub btnConnecterClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblSeconnecter.Click
-        Process.Start("http://www.prinonex.com/connexion/sidentifier")
+        OpenUrl("http://www.prinonex.com/connexion/sidentifier")
     End Sub
     Private Sub btnInscriptionClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles lblInscription.Click
         curUser.gotoRegister()

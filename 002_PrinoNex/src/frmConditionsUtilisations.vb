@@ -6,7 +6,7 @@ Public Class frmConditionsUtilisations
 
     Private Sub rtbCU_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkClickedEventArgs) Handles rtbCU.LinkClicked
         ' The link text is opened in the browser with an http prefix added.
-        Process.Start("http://" & e.LinkText)
+        clsConst.OpenUrl("http://" & e.LinkText)
     End Sub
 
     Private Sub frmConditionsUtilisations_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load

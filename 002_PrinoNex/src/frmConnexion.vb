@@ -10,6 +10,6 @@ Public Class frmConnexion
     Private Sub lklEnregistrer_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lklEnregistrer.LinkClicked
         ' ServeurBoutique must hold the shop root without a trailing slash, since the registration
         ' path is appended.
-        Process.Start(My.Settings.ServeurBoutique & "/index.php?option=com_virtuemart&page=shop.registration&Itemid=1", String.Empty)
+        clsConst.OpenUrl(My.Settings.ServeurBoutique & "/index.php?option=com_virtuemart&page=shop.registration&Itemid=1")
     End Sub
 End Class

@@ -54,7 +54,6 @@ Partial Public Class frmCotes
     Public curLanguage As clsLanguage
 
     Private currentDateValue As Date
-    Private currentHour As String
 
     Private tt As ToolTip
 

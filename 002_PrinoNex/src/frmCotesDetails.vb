@@ -15,7 +15,7 @@ Public Class frmCotesDetails
   ''' </summary>
   Public intDI As Integer
   Public blnINT As Boolean
-  Dim htBmkLinks As Hashtable
+  Protected htBmkLinks As Hashtable
   Dim blnRM As Boolean
 
   Private Sub lblHour_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblHour.TextChanged
@@ -513,7 +513,7 @@ Public Class frmCotesDetails
   ''' <summary>
   ''' Adds a 2-pixel separator row and returns its height for the caller's total.
   ''' </summary>
-  Private Function AddBlankLine(ByVal bmp2x8W As Bitmap) As Integer
+  Protected Function AddBlankLine(ByVal bmp2x8W As Bitmap) As Integer
     dgvCotesDetails.Rows.Add(String.Empty, String.Empty, bmp2x8W, String.Empty, bmp2x8W, String.Empty, bmp2x8W, String.Empty, String.Empty)
     dgvCotesDetails.Rows(dgvCotesDetails.RowCount - 1).Height = 2
     dgvCotesDetails.Rows(dgvCotesDetails.RowCount - 1).DefaultCellStyle.BackColor = SystemColors.ControlLightLight
@@ -620,7 +620,7 @@ Public Class frmCotesDetails
   ''' bookmaker changed, or either starts with "0"; otherwise an up or down arrow. The prices are
   ''' compared as strings.
   ''' </summary>
-  Private Function CompareCote(ByVal nouvelleCote As String, ByVal ancienneCote As String, ByVal nouveauBmk As String, ByVal ancienBmk As String, ByVal bmp22x8light As Bitmap) As Image
+  Protected Function CompareCote(ByVal nouvelleCote As String, ByVal ancienneCote As String, ByVal nouveauBmk As String, ByVal ancienBmk As String, ByVal bmp22x8light As Bitmap) As Image
 
     Dim myimge As Image = Nothing
     If String.IsNullOrEmpty(nouvelleCote) OrElse _
@@ -644,7 +644,7 @@ Public Class frmCotesDetails
   ''' <summary>
   ''' Empty prices and prices starting with "0", e.g. "0.00", are shown blank.
   ''' </summary>
-  Private Function afficheCote(ByVal cote As String) As String
+  Protected Function afficheCote(ByVal cote As String) As String
     If Not String.IsNullOrEmpty(cote) Then
       If cote.StartsWith("0") Then
         Return String.Empty
@@ -658,11 +658,11 @@ Public Class frmCotesDetails
 
   Private Sub dgvCotesDetails_CellContentClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvCotesDetails.CellContentClick
     ' Rows 0 to 2 are the spacer, the title row and the first blank row. Gray links are the
-    ' bookmakers with no entry in htBmkLinks. Process.Start hands the stored string to the shell.
+    ' bookmakers with no entry in htBmkLinks. The stored address opens in the browser.
     If e.ColumnIndex = 0 AndAlso e.RowIndex > 2 AndAlso _
     CType(dgvCotesDetails.CurrentCell, DataGridViewLinkCell).LinkColor <> Color.Gray AndAlso _
     htBmkLinks.ContainsKey(dgvCotesDetails.CurrentCell.Value.ToString) Then
-      System.Diagnostics.Process.Start(htBmkLinks(dgvCotesDetails.CurrentCell.Value.ToString).ToString()) 'Lance le lien
+      clsConst.OpenUrl(htBmkLinks(dgvCotesDetails.CurrentCell.Value.ToString).ToString()) 'Lance le lien
     End If
   End Sub
 
@@ -697,6 +697,51 @@ Public Class frmCotesDetails
       sf.LineAlignment = StringAlignment.Center
       e.Graphics.DrawString(.Rows(idxRow).Cells(idxCol).Value.ToString, .RowHeadersDefaultCellStyle.Font, New SolidBrush(foreColor), myrect, sf)
     End With
+  End Sub
+
+  ''' <summary>
+  ''' One block of the "own" windows: a row for the own odds (idxOwn) with its stake split, then one
+  ''' row for each best price it is built from, with its bookmaker, sign and stake share. idxBest holds
+  ''' the price index of each leg (its bookmaker follows it); parts the stake shares in the same order.
+  ''' The grid, lblDNBOwn and the window grow by the rows added.
+  ''' </summary>
+  Protected Sub AddOwnBlock(ByVal titre As String, ByVal idxOwn As Integer, ByVal parts() As String, ByVal idxBest() As Integer, ByVal signes() As String)
+    Dim bmpTile As New Bitmap(8, 22)
+    Using g As Graphics = Graphics.FromImage(bmpTile)
+      g.Clear(Color.Lavender)
+    End Using
+    Dim bmp2x8 As New Bitmap(2, 8)
+    Using g As Graphics = Graphics.FromImage(bmp2x8)
+      g.Clear(SystemColors.ControlLightLight)
+    End Using
+    Dim h As Integer = AddBlankLine(bmp2x8)
+    With dgvCotesDetails
+      .Rows.Add(titre, String.Empty, CompareCote(arrCotesDetail(idxOwn), arrCotesDetailPrec(idxOwn), String.Empty, String.Empty, bmpTile), afficheCote(arrCotesDetail(idxOwn)), bmpTile, String.Join(" / ", parts), bmpTile, String.Empty, String.Empty)
+      .Rows(.RowCount - 1).DefaultCellStyle.BackColor = Color.LightSteelBlue
+      CType(.Rows(.RowCount - 1).Cells(0), DataGridViewLinkCell).LinkColor = Color.DarkRed
+      h += .ColumnHeadersHeight
+      For i As Integer = 0 To idxBest.GetUpperBound(0)
+        Dim idx As Integer = idxBest(i)
+        h += AddBlankLine(bmp2x8)
+        .Rows.Add(arrCotesDetail(idx + 1), signes(i), CompareCote(arrCotesDetail(idx), arrCotesDetailPrec(idx), arrCotesDetail(idx + 1), arrCotesDetailPrec(idx + 1), bmpTile), afficheCote(arrCotesDetail(idx)), bmpTile, parts(i) & " %", bmpTile, String.Empty, String.Empty)
+        If Not htBmkLinks.ContainsKey(arrCotesDetail(idx + 1)) Then
+          CType(.Rows(.RowCount - 1).Cells(0), DataGridViewLinkCell).LinkColor = Color.Gray
+        End If
+        h += .ColumnHeadersHeight
+      Next
+      h += AddBlankLine(bmp2x8)
+      .Rows(1).Cells(3).Value = "Cote"
+      .Rows(1).Cells(5).Value = "Mise"
+      .Columns(1).Width = 170
+      .Columns(3).Width = 60
+      .Columns(5).Width = 80
+      .Columns(7).Width = 40
+      .Height += h
+      .ClearSelection()
+    End With
+    lblDNBOwn.Top += h
+    Me.Height += h
+    Me.CenterToScreen()
   End Sub
 
 End Class

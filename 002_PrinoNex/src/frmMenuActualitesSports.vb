@@ -161,6 +161,6 @@ Public Class frmMenuActualitesSports
 
     Private Sub lklBoutique_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lklBoutique.LinkClicked
         ' The link text is what gets opened, so editing the text changes the target.
-        Process.Start(lklBoutique.Text)
+        clsConst.OpenUrl(lklBoutique.Text)
     End Sub
 End Class

@@ -37,6 +37,6 @@ Public Class frmMessageBox
     End Sub
 
     Private Sub lklMessage_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lklMessage.LinkClicked
-        Process.Start(linkurl)
+        clsConst.OpenUrl(linkurl)
     End Sub
 End Class

@@ -6,7 +6,7 @@ Public Class frmPronosDetails
     Private htBmkLinks As Hashtable
 
     ''' <summary>
-    ''' Maps bookmaker names to the addresses passed to Process.Start. It must be set before
+    ''' Maps bookmaker names to the addresses opened in the browser. It must be set before
     ''' showPronosDetails, which calls ContainsKey on it.
     ''' </summary>
     Public WriteOnly Property BmkLinks() As Hashtable
@@ -191,7 +191,7 @@ Public Class frmPronosDetails
         ' rows pass. A grey link colour marks a name with no entry in htBmkLinks, so this check
         ' keeps the lookup from failing.
         If e.ColumnIndex = 0 AndAlso e.RowIndex > 2 AndAlso CType(dgvPronosDetails.CurrentCell, DataGridViewLinkCell).LinkColor <> Drawing.Color.Gray Then
-            Process.Start(htBmkLinks(dgvPronosDetails.CurrentCell.Value.ToString).ToString)
+            clsConst.OpenUrl(htBmkLinks(dgvPronosDetails.CurrentCell.Value.ToString).ToString)
         End If
     End Sub
 

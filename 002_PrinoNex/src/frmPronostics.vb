@@ -606,7 +606,7 @@ Public Class frmPronostics
                     ' The gray color marks bookmakers missing from htBmkLinks, so only listed
                     ' names reach the Item lookup.
                     If CType(dgvPronostics.CurrentCell, DataGridViewLinkCell).LinkColor <> Color.Gray Then
-                        Process.Start(htBmkLinks.Item(dgvPronostics.CurrentCell.Value.ToString).ToString)
+                        clsConst.OpenUrl(htBmkLinks.Item(dgvPronostics.CurrentCell.Value.ToString).ToString)
                     End If
                 End If
             End If
