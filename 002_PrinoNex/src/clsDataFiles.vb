@@ -12,7 +12,7 @@ Public Class clsDataFiles
         request.Method = WebRequestMethods.Ftp.ListDirectory 'NLST
         Dim response As FtpWebResponse = TryCast(request.GetResponse(), FtpWebResponse)
         Dim responseStream As New StreamReader(response.GetResponseStream())
-        Dim listing As [String]() = Split(responseStream.ReadToEnd(), System.Environment.NewLine)
+        Dim listing As [String]() = Split(responseStream.ReadToEnd(), vbCrLf)
         responseStream.Close()
         response.Close()
         Array.Sort(listing)
