@@ -52,6 +52,11 @@ Public Class ModalDriver
         Return True
     End Function
 
+    ''' <summary>Clicks any control as the mouse would (a Label has no PerformClick).</summary>
+    Public Shared Sub Click(ByVal c As Control)
+        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(c, {EventArgs.Empty})
+    End Sub
+
     Public Sub Dispose() Implements IDisposable.Dispose
         tmr.Stop()
         tmr.Dispose()

@@ -31,6 +31,45 @@ Public Class StartTests
     End Sub
 
     <Fact>
+    Public Sub Start_ActivationThenAgeCheckThenEveryMainButtonOpensItsWindow()
+        File.Delete(Path.Combine(Application.UserAppDataPath, "LicenseKey.txt"))
+        PrinoNex.My.MySettings.Default.SaveDateBirthUser = False
+        PrinoNex.My.MySettings.Default.DateLastRM = New Date(2026, 10, 31)
+        Using drv As New ModalDriver
+            drv.OnForm(Of frmActivationKey)(Sub(f)
+                                                f.tbxCodeIEPS.Text = f.Text.Substring("Votre code : ".Length)
+                                                f.btnValider.PerformClick()
+                                            End Sub) _
+               .OnForm(Of frmCheck)(Sub(f)
+                                        f.cboYear.Text = (Date.Today.Year - 30).ToString
+                                        f.txtEmail.Text = "joueur@example.org"
+                                        f.txtFirstName.Text = "Jean"
+                                        f.txtLastName.Text = "Martin"
+                                        ModalDriver.Click(f.lblContinue)
+                                    End Sub)
+            Dim main As New frmMain
+            main.Show()
+            Assert.NotNull(main.curUser)
+            Assert.Equal(Date.Today.AddMonths(-1).Month - 1, main.cboMois.SelectedIndex)
+            Assert.StartsWith("Les rapports mensuels de ", main.lblRMInfo.Text)
+            Assert.Equal(Date.Today, PrinoNex.My.MySettings.Default.DateLastRM)
+
+            drv.OnForm(Of frmCompte)(Sub(f) f.Close()) _
+               .OnForm(Of frmConnexion)(Sub(f) f.Close()) _
+               .OnForm(Of frmConditionsUtilisations)(Sub(f) f.Close()) _
+               .OnForm(Of frmMessageBox)(Sub(f) f.Close())
+            main.btnCalculateurs.PerformClick()
+            main.btnCompte.PerformClick()
+            main.btnConnexion.PerformClick()
+            main.btnConditions.PerformClick()
+            main.btnVersion.PerformClick()
+            Assert.Equal({"frmActivationKey", "frmCheck", "frmCompte", "frmConnexion", "frmConditionsUtilisations", "frmMessageBox"}, drv.Seen)
+            Assert.Single(Application.OpenForms.OfType(Of frmContainer))
+            main.Close()
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub EveryFormAndImageLoadsItsResources()
         Dim forms() As Type = {GetType(frmActivationKey), GetType(frmAnalyseConfidentielleF), GetType(frmCheck), GetType(frmCompte),
             GetType(frmConditionsUtilisations), GetType(frmConnexion), GetType(frmContainer), GetType(frmCotes), GetType(frmCotesDetails),
