@@ -21,13 +21,14 @@ Public Class frmMain
 
         'Contrôle de l'âge, sauf si la date de naissance est enregistrée
         If Not (My.Settings.SaveDateBirthUser AndAlso My.Settings.DateBirthUser <> Date.MinValue) Then
-            Dim frm As New frmCheck
-            frm.curUser = curUser
-            frm.showPanel(True)
-            If frm.ShowDialog() <> Windows.Forms.DialogResult.OK Then
-                Me.Close()
-                Exit Sub
-            End If
+            Using frm As New frmCheck
+                frm.curUser = curUser
+                frm.showPanel(True)
+                If frm.ShowDialog() <> Windows.Forms.DialogResult.OK Then
+                    Me.Close()
+                    Exit Sub
+                End If
+            End Using
         End If
 
         'Rapports mensuels
@@ -58,20 +59,23 @@ Public Class frmMain
     End Sub
 
     Private Sub btnCompte_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCompte.Click
-        Dim frm As New frmCompte
-        frm.curUser = curUser
-        frm.ShowDialog(Me)
+        Using frm As New frmCompte
+            frm.curUser = curUser
+            frm.ShowDialog(Me)
+        End Using
     End Sub
 
     Private Sub btnConnexion_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnConnexion.Click
-        Dim frm As New frmConnexion
-        frm.curUser = curUser
-        frm.ShowDialog(Me)
+        Using frm As New frmConnexion
+            frm.curUser = curUser
+            frm.ShowDialog(Me)
+        End Using
     End Sub
 
     Private Sub btnConditions_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnConditions.Click
-        Dim frm As New frmConditionsUtilisations
-        frm.ShowDialog(Me)
+        Using frm As New frmConditionsUtilisations
+            frm.ShowDialog(Me)
+        End Using
     End Sub
 
     Private Sub btnVersion_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnVersion.Click

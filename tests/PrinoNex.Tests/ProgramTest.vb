@@ -8,7 +8,8 @@ Imports System.Configuration
 Public MustInherit Class ProgramTest
 
     Shared Sub New()
-        Dim section = CType(ConfigurationManager.GetSection("userSettings/PrinoNex.My.MySettings"), ClientSettingsSection)
+        Dim config = ConfigurationManager.OpenExeConfiguration(GetType(ProgramTest).Assembly.Location)
+        Dim section = CType(config.GetSection("userSettings/PrinoNex.My.MySettings"), ClientSettingsSection)
         For Each element As SettingElement In section.Settings
             PrinoNex.My.MySettings.Default(element.Name) = element.Value.ValueXml.InnerText
         Next
