@@ -6,6 +6,7 @@ Imports System.Configuration
 ''' the entry program's file, which a test run does not have, so the values are applied here.
 ''' </summary>
 Public MustInherit Class ProgramTest
+    Implements IDisposable
 
     Shared Sub New()
         Dim config = ConfigurationManager.OpenExeConfiguration(GetType(ProgramTest).Assembly.Location)
@@ -13,6 +14,20 @@ Public MustInherit Class ProgramTest
         For Each element As SettingElement In section.Settings
             PrinoNex.My.MySettings.Default(element.Name) = element.Value.ValueXml.InnerText
         Next
+    End Sub
+
+    ''' <summary>
+    ''' After each test, the windows it left behind are finalized while the windows that own them still
+    ''' stand, then the open ones are closed: Mono fails on an owned window finalized after its owner.
+    ''' </summary>
+    Public Sub Dispose() Implements IDisposable.Dispose
+        GC.Collect()
+        GC.WaitForPendingFinalizers()
+        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+            f.Dispose()
+        Next
+        GC.Collect()
+        GC.WaitForPendingFinalizers()
     End Sub
 
 End Class
