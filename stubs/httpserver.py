@@ -7,9 +7,12 @@
 #   GET /ws/getbanniere.php?last_id=N
 #                                  a tiny banner page holding "<br>Id:<N+1><"
 #                                  (read by clsBanniere.GetBanniereId)
+#   POST /getuser.aspx             the sign-in (ServeurBoutique; clsUser.Connect posts
+#                                  login and the SHA-1 of the password): a user of
+#                                  stubs/data/users.txt gets an id and no product
+#                                  (unpaid), anything else an empty id (refused)
 #   anything else                  404
-# More handlers (such as the sign-in, a POST) go in as functions marked with
-# @route("POST", "/path"); see the end of the handlers section.
+# More handlers go in as functions marked with @route("GET"/"POST", "/path").
 #
 # Start:  python3 stubs/httpserver.py [PORT] [-v]   (PORT defaults to 8080)
 # Stop:   send SIGTERM or SIGINT to the process (kill PID).
@@ -26,6 +29,7 @@ from xml.sax.saxutils import escape
 
 HERE = os.path.dirname(os.path.abspath(__file__))
 BMKLINKS_FILE = os.path.join(HERE, "data", "bmklinks.txt")
+USERS_FILE = os.path.join(HERE, "data", "users.txt")
 
 # (method, path) -> function(request, query, form) returning
 # (status, content type, body as str or bytes)
@@ -87,9 +91,21 @@ def get_banniere(request, query, form):
     return 200, "text/html; charset=utf-8", html
 
 
-# The sign-in (ServeurBoutique) goes here, e.g.:
-# @route("POST", "/ws/login.php")
-# def post_login(request, query, form): ...   (form: the parsed urlencoded body)
+@route("POST", "/getuser.aspx")
+def post_getuser(request, query, form):
+    # clsUser.Connect reads child 0 of the root element as the user id (empty:
+    # refused) and the children of child 1 as the subscribed products (code,
+    # expiration date). This stand-in never gives a product.
+    user_id = ""
+    with open(USERS_FILE, encoding="utf-8") as f:
+        users = [line.strip().split("|", 1) for line in f
+                 if line.strip() and not line.startswith("#") and "|" in line]
+    for rank, (login, sha1) in enumerate(users, 1):
+        if login.strip() == first(form, "login") and sha1.strip().lower() == first(form, "password"):
+            user_id = str(rank)
+    xml = ('<?xml version="1.0" encoding="utf-8"?><user><id>%s</id><products></products></user>'
+           % user_id)
+    return 200, "text/xml; charset=utf-8", xml
 
 # ---------------------------------------------------------------- server
 

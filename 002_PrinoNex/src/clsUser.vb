@@ -105,6 +105,27 @@ Public Class clsUser
 
     End Function
 
+    Public Function Connect() As Boolean
+
+        userId = String.Empty
+        subscribedProductsList = New Generic.List(Of subscribedProduct)
+        Try
+            Dim myGetResponse As WebResponse = httpRequest(My.Settings.ServeurBoutique + "getuser.aspx").GetResponse()
+            Dim myXmlDocument As New XmlDocument()
+            myXmlDocument.Load(New XmlTextReader(myGetResponse.GetResponseStream()))
+            myGetResponse.Close()
+            userId = myXmlDocument.DocumentElement.ChildNodes(0).InnerText
+            For Each xdn As XmlNode In myXmlDocument.DocumentElement.ChildNodes(1).ChildNodes
+                subscribedProductsList.Add(New subscribedProduct With {.productCode = xdn.ChildNodes(0).InnerText,
+                                                                       .expirationDate = Convert.ToDateTime(xdn.ChildNodes(1).InnerText)})
+            Next
+        Catch ex As Exception
+            userId = String.Empty
+        End Try
+        Return Not String.IsNullOrEmpty(userId)
+
+    End Function
+
     Public Function isProductSubscribed(ByVal strProductCode As String, Optional ByVal silentMode As Boolean = True, Optional category As String = "") As Boolean
 
         Dim blnProductSubscribed As Boolean = False

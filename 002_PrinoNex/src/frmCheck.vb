@@ -221,7 +221,7 @@ Public Class frmCheck
 
     End Function
 
-    Private Sub txt_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txt_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtEmail.TextChanged, txtFirstName.TextChanged, txtLastName.TextChanged
         ' Dismiss any current error.
         ErrorProvider1.Clear()
     End Sub

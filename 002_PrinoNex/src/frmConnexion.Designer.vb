@@ -29,11 +29,12 @@ Partial Class frmConnexion
         Me.txtIdentifiant = New System.Windows.Forms.TextBox
         Me.txtPassword = New System.Windows.Forms.TextBox
         Me.lklEnregistrer = New System.Windows.Forms.LinkLabel
+        Me.chkSave = New System.Windows.Forms.CheckBox
         Me.SuspendLayout()
         '
         'btnConnexion
         '
-        Me.btnConnexion.Location = New System.Drawing.Point(105, 65)
+        Me.btnConnexion.Location = New System.Drawing.Point(105, 88)
         Me.btnConnexion.Name = "btnConnexion"
         Me.btnConnexion.Size = New System.Drawing.Size(121, 23)
         Me.btnConnexion.TabIndex = 3
@@ -76,19 +77,30 @@ Partial Class frmConnexion
         'lklEnregistrer
         '
         Me.lklEnregistrer.AutoSize = True
-        Me.lklEnregistrer.Location = New System.Drawing.Point(23, 70)
+        Me.lklEnregistrer.Location = New System.Drawing.Point(23, 93)
         Me.lklEnregistrer.Name = "lklEnregistrer"
         Me.lklEnregistrer.Size = New System.Drawing.Size(65, 13)
         Me.lklEnregistrer.TabIndex = 2
         Me.lklEnregistrer.TabStop = True
         Me.lklEnregistrer.Text = "S'enregistrer"
         '
+        'chkSave
+        '
+        Me.chkSave.AutoSize = True
+        Me.chkSave.Location = New System.Drawing.Point(25, 65)
+        Me.chkSave.Name = "chkSave"
+        Me.chkSave.Size = New System.Drawing.Size(163, 17)
+        Me.chkSave.TabIndex = 2
+        Me.chkSave.Text = "Sauvegarder mes identifiants"
+        Me.chkSave.UseVisualStyleBackColor = True
+        '
         'frmConnexion
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.BackColor = System.Drawing.SystemColors.ControlLightLight
-        Me.ClientSize = New System.Drawing.Size(255, 94)
+        Me.ClientSize = New System.Drawing.Size(255, 117)
+        Me.Controls.Add(Me.chkSave)
         Me.Controls.Add(Me.lklEnregistrer)
         Me.Controls.Add(Me.txtPassword)
         Me.Controls.Add(Me.txtIdentifiant)
@@ -113,4 +125,5 @@ Partial Class frmConnexion
     Friend WithEvents txtIdentifiant As System.Windows.Forms.TextBox
     Friend WithEvents txtPassword As System.Windows.Forms.TextBox
     Friend WithEvents lklEnregistrer As System.Windows.Forms.LinkLabel
+    Friend WithEvents chkSave As System.Windows.Forms.CheckBox
 End Class
