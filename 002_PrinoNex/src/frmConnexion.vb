@@ -24,8 +24,7 @@ Public Class frmConnexion
     End Sub
 
     Private Sub lklEnregistrer_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lklEnregistrer.LinkClicked
-        ' ServeurBoutique must hold the shop root without a trailing slash, since the registration
-        ' path is appended.
-        clsConst.OpenUrl(My.Settings.ServeurBoutique & "/index.php?option=com_virtuemart&page=shop.registration&Itemid=1")
+        ' ServeurBoutique holds the shop root with its trailing slash, as frmWebControl needs it.
+        clsConst.OpenUrl(My.Settings.ServeurBoutique & "index.php?option=com_virtuemart&page=shop.registration&Itemid=1")
     End Sub
 End Class

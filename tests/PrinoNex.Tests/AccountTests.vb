@@ -111,9 +111,34 @@ Public Class AccountTests
     End Sub
 
     <Fact>
+    Public Sub TerritoryCheck_RefusesWithoutTheAttestationAndSavesItWhenAsked()
+        Dim user As New clsUser
+        user.initTrace()
+        Using drv As New ModalDriver, frm As New frmCheck With {.curUser = user}
+            frm.showPanel(False)
+            frm.Show()
+            drv.OnMessageBox()
+            Continuer(frm)
+            Assert.Equal({"MessageBoxForm"}, drv.Seen)
+            Assert.Equal(DialogResult.Cancel, frm.DialogResult)
+        End Using
+        Using frm As New frmCheck With {.curUser = user}
+            frm.showPanel(False)
+            frm.Show()
+            frm.chkAttest.Checked = True
+            frm.chkSaveAttest.Checked = True
+            Continuer(frm)
+            Assert.Equal(DialogResult.OK, frm.DialogResult)
+        End Using
+        Assert.True(PrinoNex.My.MySettings.Default.InternationalLocationAttestation)
+        PrinoNex.My.MySettings.Default.InternationalLocationAttestation = False
+    End Sub
+
+    <Fact>
     Public Sub Terms_LoadTheFileBesideTheProgram()
-        ' xunit runs a shadow copy of the program, without the file that ships beside it.
-        File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "condut.rtf"), Path.Combine(PrinoNex.My.Application.Info.DirectoryPath, "condut.rtf"), True)
+        ' A shadow copy of the program (xunit's default) lacks the file that ships beside it.
+        Dim conditions As String = Path.Combine(PrinoNex.My.Application.Info.DirectoryPath, "condut.rtf")
+        If Not File.Exists(conditions) Then File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "condut.rtf"), conditions)
         Using frm As New frmConditionsUtilisations
             frm.Show()
             Assert.Contains("Conditions générales d'utilisation", frm.rtbCU.Text)
