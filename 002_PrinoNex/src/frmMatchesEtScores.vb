@@ -21,7 +21,7 @@ Public Class frmMatchesEtScores
     ''' </summary>
     Dim cancelBgw As Boolean = False
 
-    Private Sub dtpDateMatches_CloseUp(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles dtpDateMatches.CloseUp
+    Private Sub dtpDateMatches_CloseUp(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles dtpDateMatches.CloseUp, dtpDateMatches.ValueChanged
         Me.currentDateValue = Me.dtpDateMatches.Value
         Me.dgvMatchesEtScores.Rows.Clear()
         Me.lblNbMatchs.Visible = False
@@ -622,9 +622,9 @@ Public Class frmMatchesEtScores
     ''' Loads the downloaded file with the monthly-mode field offsets.
     ''' </summary>
     Private Sub bgw_RunWorkerCompleted(ByVal sender As System.Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles bgw.RunWorkerCompleted
+        Me.tmrRM.Stop()
         If Me.cancelBgw Then Exit Sub
         Me.AfficheDonnees(Application.UserAppDataPath & "\" & Me.nomFichierRM, True)
-        Me.tmrRM.Stop()
         Me.lblChargement.Visible = False
     End Sub
     ''' <summary>
