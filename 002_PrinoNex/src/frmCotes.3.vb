@@ -438,7 +438,7 @@ Partial Public Class frmCotes
                 lblChargement.Visible = False
                 bOK = False
                 Cursor.Current = Cursors.Default
-                clsMessageBox.show("0")
+                clsMessageBox.showMessage("0")
             End If
 
         Next i

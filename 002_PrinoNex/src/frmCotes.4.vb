@@ -81,12 +81,12 @@ Partial Public Class frmCotes
                 ' Ne doit pas ramener le fichier courant (CotesPince.dat)
                 ' Ne doit pas ramener les fichiers ajoutés durant la journée,
                 '   après le téléchargement de la journée 0 =< CurrentHour
-                Dim filesName() As System.IO.FileInfo = dirSurvey.GetFiles(strNomFichiers)
+                Dim filesName() As System.IO.FileInfo = If(strNomFichiers = "", New System.IO.FileInfo() {}, dirSurvey.GetFiles(strNomFichiers))
                 Dim ltriFiles As SortedList
                 If filesName.Length > 0 Then
                     ltriFiles = New SortedList
                     For intFile As Integer = 0 To filesName.Length - 1
-                        If filesName(intFile).FullName <> strFichierDonnees Then
+                        If filesName(intFile).FullName <> Path.GetFullPath(strFichierDonnees) Then
                             ' The two characters starting eight from the end of the file name are
                             ' read as the snapshot hour and compared as text. This works only
                             ' because both sides are two-digit, zero-padded hours. A name shorter
@@ -183,7 +183,7 @@ Partial Public Class frmCotes
                 Dim ltriFiles As New SortedList
                 If filesName.Length > 0 Then
                     For intFile As Integer = 0 To filesName.Length - 1
-                        If filesName(intFile).FullName <> strFichierDonnees Then
+                        If filesName(intFile).FullName <> Path.GetFullPath(strFichierDonnees) Then
                             ' Keyed by write time, so the last entry at 168 is the newest file.
                             ' Two files with an identical write time make Add throw.
                             ltriFiles.Add(filesName(intFile).LastWriteTime, filesName(intFile).Name)

@@ -30,7 +30,7 @@ Partial Public Class frmCotes
 
     If currentSport = "BASKETBALL" Then
       optionalColCount = 6
-      titles = "'1;X;2;H;A;1;;X;;2;;" & If(rbtINT.Checked, "Dom;;Ext;;1X;;X2;;", "") & "Dom;;Distribution;Ext;;Distribution;1X;Distribution 1;Distribution X;X2;Distribution X;Distribution 2;"
+      titles = "'1;X;2;1;;X;;2;;" & If(rbtINT.Checked, "Dom;;Ext;;1X;;X2;;", "") & "Dom;;Distribution;Ext;;Distribution;1X;Distribution 1;Distribution X;X2;Distribution X;Distribution 2;"
 
     End If
 
@@ -199,6 +199,8 @@ Partial Public Class frmCotes
         htColCpteSub2.Add(drm(0) & drm(1), sortedListOU)
       End If
     Next
+    ' idxHA is shared with the sort, so it is set back after the scan.
+    idxHA -= 1
 
     Dim sb As New StringBuilder
 
@@ -259,13 +261,13 @@ Partial Public Class frmCotes
                   sb.Append(dtc.Value.ToString & ";" & Split(htOpened1(key).ToString, "|")(0) & ";")
                 Else
 
-                  sb.Append(dtc.Value.ToString & ";" & jsonAr(0)(idxDNBBmk1) & ";")
+                  sb.Append(dtc.Value.ToString & ";" & jsonAr(0)(If(currentSport = "BASKETBALL", idxBHABmk1, idxDNBBmk1)) & ";")
                 End If
               Case idxColDNBExt
                 If currentSport = "HOCKEY" OrElse currentSport = "HANDBALL" Then
                   sb.Append(dtc.Value.ToString & ";" & Split(htOpened1(key).ToString, "|")(1) & ";")
                 Else
-                  sb.Append(dtc.Value.ToString & ";" & jsonAr(0)(idxDNBBmk2) & ";")
+                  sb.Append(dtc.Value.ToString & ";" & jsonAr(0)(If(currentSport = "BASKETBALL", idxBHABmk2, idxDNBBmk2)) & ";")
                 End If
 
               Case idxColDNBODom

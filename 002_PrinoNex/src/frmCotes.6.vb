@@ -181,9 +181,9 @@ e.ColumnIndex = dgvCotes.Columns("colAO2").Index) Then
 (nouvelleCote <> ancienneCote) AndAlso (nouveauBmk = ancienBmk) Then
             If nouvelleCote.StartsWith("0") OrElse ancienneCote.StartsWith("0") Then
                 rc = bmp22x8light
-            ElseIf nouvelleCote > ancienneCote Then
+            ElseIf Val(nouvelleCote) > Val(ancienneCote) Then
                 rc = My.Resources._23x8up
-            ElseIf nouvelleCote < ancienneCote Then
+            ElseIf Val(nouvelleCote) < Val(ancienneCote) Then
                 rc = My.Resources._23x8down
             End If
         Else
@@ -243,7 +243,7 @@ e.ColumnIndex = dgvCotes.Columns("colAO2").Index) Then
         Me.Close()
     End Sub
 
-    Private Sub cboHoraire_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboHoraire.TextChanged
+    Private Sub cboHoraire_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboHoraire.TextChanged, cboHoraire.SelectedIndexChanged
         If Not String.IsNullOrEmpty(cboHoraire.Text) Then
             ' Only the first two characters are read, so the text must be at least two characters
             ' long.

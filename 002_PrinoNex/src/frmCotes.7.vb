@@ -101,15 +101,17 @@ Partial Public Class frmCotes
             If orderIndex < idxHA Then
                 For Each match As String In lstMatchs.Values
                     Dim parts As String() = match.Split("|"c)
-
+                    ' In the monthly report each row keeps its own sport's layout: basketball
+                    ' fields sit 6 further on than the others (idxAve1 is 6 + the current di).
+                    Dim decal As Integer = If(blnRM AndAlso Not nomColonne.Contains("AHA"), If(parts(0).ToUpper = "BASKETBALL", 6, 0) + 6 - idxAve1, 0)
 
                     val = 0
                     ' Stored odds use "." as the decimal mark, so it is swapped for "," when the
                     ' culture expects one.
                     If My.Application.Culture.NumberFormat.NumberDecimalSeparator = "," Then
-                        val = Double.Parse(parts(orderIndex).Replace(".", ","))
+                        val = Double.Parse(parts(orderIndex + decal).Replace(".", ","))
                     Else
-                        val = Double.Parse(parts(orderIndex))
+                        val = Double.Parse(parts(orderIndex + decal))
                     End If
 
 
@@ -123,11 +125,11 @@ Partial Public Class frmCotes
             Else
                 For Each match As String In lstMatchs.Values
                     Dim parts As String() = match.Split("|"c)
-                    Dim haPosition As Integer = idxHA
+                    Dim haPosition As Integer = idxHA + If(blnRM, If(parts(0).ToUpper = "BASKETBALL", 6, 0) + 6 - idxAve1, 0)
                     ' Over/under lines follow an "OVERUNDER" marker. Without the marker, the
                     ' search starts at idxHA.
                     If haValue = "2.5" Then
-                        For i As Integer = idxHA To parts.GetUpperBound(0)
+                        For i As Integer = haPosition To parts.GetUpperBound(0)
                             If parts(i).ToUpper = "OVERUNDER" Then
                                 haPosition = i
                                 Exit For

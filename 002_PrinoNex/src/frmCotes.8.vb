@@ -18,7 +18,7 @@ Partial Public Class frmCotes
 
         ' InitIndex does not set these four positions. In RM mode two extra leading fields come
         ' first, so they move by the same 2 that InitIndex adds to the others.
-        If blnRM Then
+        If blnRM AndAlso idxTime = 0 Then
             idxTime += 2
             idxMatch += 2
             idxCountry += 2
@@ -234,10 +234,10 @@ Partial Public Class frmCotes
 
                         InitIndex(di)
 
-                        ' In RM mode every sport except SOCCER uses the home/away branch for the
+                        ' In RM mode every sport except FOOTBALL uses the home/away branch for the
                         ' DNB columns.
                         blnHomeAway = True
-                        If strSpt = "SOCCER" Then
+                        If strSpt = "FOOTBALL" Then
                             blnHomeAway = False
                         End If
                     End If
@@ -310,7 +310,7 @@ Partial Public Class frmCotes
 
                     ' Header rows are counted at template height, like match rows.
                     .Rows.Add(objCotes)
-                    d += .RowTemplate.Height
+                    d += .Rows(.RowCount - 1).Height
                     .Rows(.RowCount - 1).DefaultCellStyle.BackColor = Color.LightSteelBlue
                     .Rows(.RowCount - 1).DefaultCellStyle.ForeColor = Color.DarkRed
                     .Rows(.RowCount - 1).Cells(colSepBO).Style.BackColor = SystemColors.ControlLightLight
@@ -558,7 +558,7 @@ Partial Public Class frmCotes
                 objCotes(colDCOX2) = afficheCote(tCote(idxDCownX2))
 
                 .Rows.Add(objCotes)
-                d += .RowTemplate.Height
+                d += .Rows(.RowCount - 1).Height
 
                 ' Keeps the parsed current and previous fields with the row.
                 .Rows(.RowCount - 1).Tag = New String()() {tCote, tCotePrec} 'référence

@@ -22,7 +22,7 @@ Public Class frmCotesDetails
 
   End Sub
 
-  Private Sub dgvTitles_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvTitles.CellClick
+  Private Sub dgvTitles_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellMouseEventArgs) Handles dgvTitles.ColumnHeaderMouseClick
     ' showCotesDetails adds 2 to intDI when blnRM is set, so it is taken back first; without this
     ' each title click would shift the indexes by another 2.
     If blnRM Then intDI = intDI - 2
@@ -617,8 +617,7 @@ Public Class frmCotesDetails
 
   ''' <summary>
   ''' Returns the plain tile, with no arrow, when either price is empty, both are equal, the
-  ''' bookmaker changed, or either starts with "0"; otherwise an up or down arrow. The prices are
-  ''' compared as strings.
+  ''' bookmaker changed, or either starts with "0"; otherwise an up or down arrow.
   ''' </summary>
   Protected Function CompareCote(ByVal nouvelleCote As String, ByVal ancienneCote As String, ByVal nouveauBmk As String, ByVal ancienBmk As String, ByVal bmp22x8light As Bitmap) As Image
 
@@ -632,9 +631,9 @@ Public Class frmCotesDetails
       ' A price starting with "0" counts as absent, as in afficheCote.
       If (nouvelleCote.StartsWith("0") OrElse ancienneCote.StartsWith("0")) Then
         myimge = bmp22x8light
-      ElseIf nouvelleCote > ancienneCote Then
+      ElseIf Val(nouvelleCote) > Val(ancienneCote) Then
         myimge = My.Resources._23x8up
-      ElseIf nouvelleCote < ancienneCote Then
+      ElseIf Val(nouvelleCote) < Val(ancienneCote) Then
         myimge = My.Resources._23x8down
       End If
     End If

@@ -56,7 +56,16 @@ Public Class frmMesSelections
     Public Sub New()
 
         InitializeComponent()
-
+        ' Mono's preview has a toolbar whose Print button (Tag 0) prints nothing, and it leaves the
+        ' document printing into the preview: this prints on the printer, as .NET's button does.
+        ' .NET's preview has no ToolBar, so this adds nothing there.
+        For Each tb As ToolBar In PrintPreviewDialog1.Controls.OfType(Of ToolBar)()
+            AddHandler tb.ButtonClick, Sub(s, ev)
+                                           If CStr(ev.Button.Tag) <> "0" Then Return
+                                           PrintPreviewDialog1.Document.PrintController = New System.Drawing.Printing.StandardPrintController
+                                           PrintPreviewDialog1.Document.Print()
+                                       End Sub
+        Next
 
         ' Read List data file.
         Dim reader As New XmlSerializer(GetType(List(Of CoteSelection)))
