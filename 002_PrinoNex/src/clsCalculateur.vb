@@ -397,8 +397,8 @@ Public Class clsCalculateur
 
         mBeneficeA = mGainA - mMise
         mBeneficeB = mGainB - mMise
-        mBeneficeAArr = mGainAArr - mMise
-        mBeneficeBArr = mGainBArr - mMise
+        mBeneficeAArr = mGainAArr - mMiseFinaleArr
+        mBeneficeBArr = mGainBArr - mMiseFinaleArr
 
         mRendementA = mBeneficeA / (mMiseA + mMiseB)
         mRendementB = mBeneficeB / (mMiseA + mMiseB)
@@ -429,13 +429,13 @@ Public Class clsCalculateur
 
         mBeneficeA = mGainA - mMise
         mBeneficeB = mGainB - mMise
-        mBeneficeAArr = mGainAArr - mMise
-        mBeneficeBArr = mGainBArr - mMise
+        mBeneficeAArr = mGainAArr - mMiseFinaleArr
+        mBeneficeBArr = mGainBArr - mMiseFinaleArr
 
         mRendementA = mBeneficeA / mMise
         mRendementB = mBeneficeB / mMise
-        mRendementAArr = mBeneficeAArr / mMise
-        mRendementBArr = mBeneficeBArr / mMise
+        mRendementAArr = mBeneficeAArr / mMiseFinaleArr
+        mRendementBArr = mBeneficeBArr / mMiseFinaleArr
 
     End Sub
 

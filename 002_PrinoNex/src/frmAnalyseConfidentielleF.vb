@@ -31,7 +31,7 @@ Public Class frmAnalyseConfidentielleF
 
     Private Sub LinkLabel1_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
 
-        If Not Me.curUser.isProductSubscribed("ANLC", True, "") Then
+        If Not Me.curUser.isProductSubscribed("ALC", True, "") Then
             clsConst.OpenUrl("http://" & Me.LinkLabel1.Text)
             Exit Sub
         End If
@@ -41,7 +41,7 @@ Public Class frmAnalyseConfidentielleF
         frm.Show()
         frm = Nothing
 
-        Me.curUser.mktTrace("ANLC", "")
+        Me.curUser.mktTrace("ALC", "")
     End Sub
 
     Private Sub frmAnalyseConfidentielleF_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
