@@ -469,7 +469,7 @@ Partial Class ucCalculateur
       Me.lblValeurIndice.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
       Me.lblValeurIndice.Location = New System.Drawing.Point(615, 216)
       Me.lblValeurIndice.Name = "lblValeurIndice"
-      Me.lblValeurIndice.Size = New System.Drawing.Size(136, 16)
+      Me.lblValeurIndice.Size = New System.Drawing.Size(136, 17)
       Me.lblValeurIndice.TabIndex = 81
       Me.lblValeurIndice.TextAlign = System.Drawing.ContentAlignment.TopCenter
       '
@@ -490,7 +490,7 @@ Partial Class ucCalculateur
       Me.lblWarning.ForeColor = System.Drawing.Color.DarkRed
       Me.lblWarning.Location = New System.Drawing.Point(515, 235)
       Me.lblWarning.Name = "lblWarning"
-      Me.lblWarning.Size = New System.Drawing.Size(273, 13)
+      Me.lblWarning.Size = New System.Drawing.Size(273, 14)
       Me.lblWarning.TabIndex = 83
       Me.lblWarning.Text = "Label1"
       '

@@ -479,7 +479,7 @@ Partial Class ucMiniRisque
         Me.lblWarning.ForeColor = System.Drawing.Color.DarkRed
         Me.lblWarning.Location = New System.Drawing.Point(515, 256)
         Me.lblWarning.Name = "lblWarning"
-        Me.lblWarning.Size = New System.Drawing.Size(273, 13)
+        Me.lblWarning.Size = New System.Drawing.Size(273, 14)
         Me.lblWarning.TabIndex = 82
         Me.lblWarning.Text = "Label1"
         '
@@ -505,7 +505,7 @@ Partial Class ucMiniRisque
         Me.lblValeurIndice.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblValeurIndice.Location = New System.Drawing.Point(615, 233)
         Me.lblValeurIndice.Name = "lblValeurIndice"
-        Me.lblValeurIndice.Size = New System.Drawing.Size(136, 16)
+        Me.lblValeurIndice.Size = New System.Drawing.Size(136, 17)
         Me.lblValeurIndice.TabIndex = 80
         Me.lblValeurIndice.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
