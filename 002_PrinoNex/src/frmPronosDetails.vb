@@ -45,7 +45,7 @@ Public Class frmPronosDetails
 
             .Rows.Clear()
 
-            .Rows.Add(String.Empty, String.Empty, String.Empty, String.Empty, String.Empty, String.Empty)
+            .Rows.Add(String.Empty, String.Empty, String.Empty, String.Empty, String.Empty)
 
             'AJOUTE ESPACE AVANT TITRES COLONNES
             .Rows(.RowCount - 1).Height = 8
@@ -53,7 +53,7 @@ Public Class frmPronosDetails
             hDetailLine += 8
 
             'TITRES COLONNES :
-            .Rows.Add("Bookmakers", String.Empty, String.Empty, String.Empty, String.Empty, String.Empty)
+            .Rows.Add("Bookmakers", String.Empty, String.Empty, String.Empty, String.Empty)
             ' Row-level colours set on the spacer and title rows override this grid default.
             .DefaultCellStyle.BackColor = Drawing.Color.Lavender
             .Rows(1).DefaultCellStyle.BackColor = Drawing.Color.LightSteelBlue
@@ -130,12 +130,12 @@ Public Class frmPronosDetails
 
         For i As Integer = 1 To nbLine
             Height += AddBlankLine()
-            dgvPronosDetails.Rows.Add(String.Empty, String.Empty, String.Empty, String.Empty, String.Empty, String.Empty)
+            dgvPronosDetails.Rows.Add(String.Empty, String.Empty, String.Empty, String.Empty, String.Empty)
             Height += dgvPronosDetails.RowTemplate.Height
         Next i
 
         Height += AddBlankLine()
-        dgvPronosDetails.Rows.Add("- Pas de cotation actuellement disponible pour ce pari -", String.Empty, String.Empty, String.Empty, String.Empty, String.Empty)
+        dgvPronosDetails.Rows.Add("- Pas de cotation actuellement disponible pour ce pari -", String.Empty, String.Empty, String.Empty, String.Empty)
         Height += dgvPronosDetails.RowTemplate.Height
         dgvPronosDetails.Rows(dgvPronosDetails.RowCount - 1).Cells(0).Style.ForeColor = Drawing.Color.DarkRed
 
@@ -150,7 +150,7 @@ Public Class frmPronosDetails
     ''' height.
     ''' </summary>
     Private Function AddBlankLine() As Integer
-        dgvPronosDetails.Rows.Add(String.Empty, String.Empty, String.Empty, String.Empty, String.Empty, String.Empty)
+        dgvPronosDetails.Rows.Add(String.Empty, String.Empty, String.Empty, String.Empty, String.Empty)
         dgvPronosDetails.Rows(dgvPronosDetails.RowCount - 1).Height = 2
         dgvPronosDetails.Rows(dgvPronosDetails.RowCount - 1).DefaultCellStyle.BackColor = SystemColors.ControlLightLight
 

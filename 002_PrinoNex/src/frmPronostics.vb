@@ -20,7 +20,7 @@ Public Class frmPronostics
     ''' Changing the date clears the grid and restarts the blinking. Nothing is downloaded until a
     ''' sport label is clicked.
     ''' </summary>
-    Private Sub dtpDatePronostics_CloseUp(ByVal sender As Object, ByVal e As System.EventArgs) Handles dtpDatePronostics.CloseUp
+    Private Sub dtpDatePronostics_CloseUp(ByVal sender As Object, ByVal e As System.EventArgs) Handles dtpDatePronostics.CloseUp, dtpDatePronostics.ValueChanged
         currentDateValue = dtpDatePronostics.Value
         dgvPronostics.Rows.Clear()
         btnResultats.Enabled = False
@@ -598,7 +598,7 @@ Public Class frmPronostics
                     fPronosDetails.prono = dgvPronostics.Rows.Item(e.RowIndex).Cells("colPronostic").Value.ToString
                     fPronosDetails.coteFavori = dgvPronostics.Rows.Item(e.RowIndex).Cells("colCote").Value.ToString
                     fPronosDetails.showPronosDetails()
-                    fPronosDetails.lblHour.Text = "    " + dtpDatePronostics.Value.ToString("d") + " - " + dgvPronostics.Rows.Item(e.RowIndex).Cells("colHeure").Value.ToString
+                    fPronosDetails.lblHour.Text = "    " + If(anneeRMprono = 0, dtpDatePronostics.Value, New Date(anneeRMprono, moisRMprono, CInt(Strings.Right(dgvPronostics.Rows.Item(e.RowIndex).Cells("colJour").Value.ToString, 2)))).ToString("d") + " - " + dgvPronostics.Rows.Item(e.RowIndex).Cells("colHeure").Value.ToString
                     fPronosDetails.lblMatch.Text = dgvPronostics.Rows.Item(e.RowIndex).Cells("colMatch").Value.ToString + "    "
                     fPronosDetails.Show()
                     fPronosDetails = Nothing

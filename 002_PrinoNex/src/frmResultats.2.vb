@@ -150,13 +150,12 @@ Partial Public Class frmResultats
                     ' The body runs once before EndOfStream is first checked.
                     Do 'boucle jusqu'à la fin du fichier temporaire
                         strLigneFichier = readerFichier.ReadLine
-                        ' Every line must split into at least 9 fields, or 11 + i when Tag is "2".
+                        ' Every line must split into at least 9 + i fields, or 11 + i when Tag is "2".
                         ' A shorter line raises an index error that stops the loop and goes to the
                         ' Catch. The rows already added stay in the grid.
                         Dim strLigneElement() As String = Split(strLigneFichier, "|")
-                        ' Only lines with a non-empty field 8 become rows. This index is 8
-                        ' whatever the value of i.
-                        If Not String.IsNullOrEmpty(strLigneElement(8)) Then
+                        ' Only lines with a non-empty result (field 8 + i) become rows.
+                        If Not String.IsNullOrEmpty(strLigneElement(s)) Then
                             strMoisAnnee = String.Empty
                             strDate = String.Empty
                             If blnRM Then 'la date est le mois et le jour
