@@ -5,7 +5,6 @@
 ''' </summary>
 Public Class CalculatorTests
     Inherits ProgramTest
-    Implements IDisposable
 
     Private container As frmContainer
 
@@ -175,10 +174,6 @@ Public Class CalculatorTests
         ' 1 / (1/2,1 + 1/3,3 + 1/3,4) = 1 / 1,073340 = 93,17 %; 1 / (2/1,9) = 95 %.
         Assert.Equal("93,17 % | 6,83 %", Lit(uc, "TauxVersement3", "CommissionBookmaker3"))
         Assert.Equal("95,00 % | 5,00 %", Lit(uc, "TauxVersement2", "CommissionBookmaker2"))
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        container?.Dispose()
     End Sub
 
 End Class

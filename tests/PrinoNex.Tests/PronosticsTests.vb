@@ -5,10 +5,6 @@
 Public Class PronosticsTests
     Inherits ProgramTest
 
-    Private Shared Sub Clic(ByVal c As Control)
-        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
-    End Sub
-
     Private Shared Sub ClicCellule(ByVal dgv As DataGridView, ByVal col As String, ByVal row As Integer)
         dgv.CurrentCell = dgv.Rows(row).Cells(col)
         GetType(DataGridView).GetMethod("OnCellClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(dgv, {New DataGridViewCellEventArgs(dgv.Columns(col).Index, row)})
@@ -22,7 +18,7 @@ Public Class PronosticsTests
         Return drv.OnForm(Of frmCheck)(Sub(f)
                                            f.chkAttest.Checked = True
                                            f.chkSaveAttest.Checked = enregistrer
-                                           Clic(f.lblContinue)
+                                           ModalDriver.Click(f.lblContinue)
                                        End Sub)
     End Function
 
@@ -41,13 +37,13 @@ Public Class PronosticsTests
         Using drv As New ModalDriver, frm As frmPronostics = Pronostics()
             drv.OnMessageBox()
             frm.dtpDatePronostics.Value = New Date(2026, 12, 5)
-            Clic(frm.lblFootball)
+            ModalDriver.Click(frm.lblFootball)
             Assert.Equal(7, frm.dgvPronostics.RowCount)
             Assert.Equal("15:00|Ligue 2|Rodez - Bastia|1.52|Dom.|Pari Composé|C", Ligne(frm.dgvPronostics.Rows(0)))
             Assert.True(frm.btnResultats.Enabled)
 
             frm.dtpDatePronostics.Value = New Date(2026, 11, 20)
-            Clic(frm.lblFootball)
+            ModalDriver.Click(frm.lblFootball)
             Assert.Equal({"MessageBoxForm"}, drv.Seen)
             Assert.Equal(0, frm.dgvPronostics.RowCount)
             Assert.False(frm.btnResultats.Enabled)
@@ -60,20 +56,20 @@ Public Class PronosticsTests
             Using drv As New ModalDriver, frm As frmPronostics = Pronostics()
                 frm.dtpDatePronostics.Value = New Date(2026, 12, 3)
                 frm.cboTypePronostic.SelectedIndex = 1
-                Clic(frm.lblHockey)
+                ModalDriver.Click(frm.lblHockey)
                 Assert.EndsWith("\fr_Hockey_pronosDC_20261203.txt", frm.dgvPronostics.Tag.ToString)
                 Assert.Equal("13:30|Ligue Magnus|Gap - Rouen|1.22|1X|Pari Composé|C", Ligne(frm.dgvPronostics.Rows(0)))
 
                 Attester(drv, True)
                 frm.rbtINT.Checked = True
                 frm.cboTypePronostic.SelectedIndex = 2
-                Clic(frm.lblBasketball)
+                ModalDriver.Click(frm.lblBasketball)
                 Assert.EndsWith("\Basketball_pronos_20261203.txt", frm.dgvPronostics.Tag.ToString)
                 Assert.Equal("Index", frm.dgvPronostics.Columns("colPronostic").HeaderText)
                 Assert.Equal("16:15|NBA|Bucks - Knicks|2.05|1|C", Ligne(frm.dgvPronostics.Rows(0)))
 
                 frm.cboTypePronostic.SelectedIndex = 1
-                Clic(frm.lblHandball)
+                ModalDriver.Click(frm.lblHandball)
                 Assert.EndsWith("\Handball_pronosDC_20261203.txt", frm.dgvPronostics.Tag.ToString)
                 Assert.Equal(4, frm.dgvPronostics.RowCount)
                 Assert.Equal({"frmCheck"}, drv.Seen)
@@ -93,7 +89,7 @@ Public Class PronosticsTests
             Attester(drv, False)
             frm.rbtINT.Checked = True
             frm.dtpDatePronostics.Value = New Date(2026, 12, 5)
-            Clic(frm.lblFootball)
+            ModalDriver.Click(frm.lblFootball)
 
             ClicCellule(frm.dgvPronostics, "colBookmaker", 1)
             Dim details As frmPronosDetails = Application.OpenForms.OfType(Of frmPronosDetails).Single()
@@ -113,7 +109,7 @@ Public Class PronosticsTests
     Public Sub Archives_ShowTheSettledResultsOfTheShownDay()
         Using drv As New ModalDriver, frm As frmPronostics = Pronostics()
             frm.dtpDatePronostics.Value = New Date(2026, 12, 7)
-            Clic(frm.lblFootball)
+            ModalDriver.Click(frm.lblFootball)
             frm.btnResultats.PerformClick()
             Dim res As frmResultats = Application.OpenForms.OfType(Of frmResultats).Single()
             Assert.Equal(4, res.dgvResultats.RowCount)

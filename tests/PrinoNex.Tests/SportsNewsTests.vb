@@ -4,7 +4,6 @@
 ''' </summary>
 Public Class SportsNewsTests
     Inherits ProgramTest
-    Implements IDisposable
 
     Private ReadOnly user As New clsUser
     Private ReadOnly container As New frmContainer With {.curUser = user}
@@ -64,12 +63,6 @@ Public Class SportsNewsTests
         Assert.Equal(New Rectangle(0, 200, container.ClientSize.Width, container.wb.Height), container.wb.Bounds)
         Assert.Equal(container.wb.Bottom + 30, container.pcbAdv.Top)
         Assert.Equal(Screen.PrimaryScreen.WorkingArea.Height, container.Height)
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-            f.Dispose()
-        Next
     End Sub
 
 End Class

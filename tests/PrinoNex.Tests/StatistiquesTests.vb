@@ -5,10 +5,6 @@
 Public Class StatistiquesTests
     Inherits ProgramTest
 
-    Private Shared Sub Clic(ByVal ctl As Control)
-        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(ctl, {EventArgs.Empty})
-    End Sub
-
     Private Shared Sub Souris(ByVal ctl As Control, ByVal evenement As String, Optional ByVal x As Integer = 5, Optional ByVal y As Integer = 5)
         GetType(Control).GetMethod(evenement, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(ctl, {New MouseEventArgs(MouseButtons.Left, 1, x, y, 0)})
     End Sub
@@ -17,7 +13,7 @@ Public Class StatistiquesTests
     Private Shared Sub Charge(ByVal frm As frmStatistiques, ByVal sport As Label, ByVal debut As Date, ByVal fin As Date)
         frm.dtpDebut.Value = debut
         frm.dtpFin.Value = fin
-        Clic(sport)
+        ModalDriver.Click(sport)
         Assert.True(ModalDriver.PumpUntil(Function() Not frm.lblChargement.Visible))
     End Sub
 
