@@ -1,6 +1,26 @@
 Public Class CotesTests
     Inherits ProgramTest
 
+    ''' <summary>
+    ''' The arrows are blank placeholder images, alike but for their names: the program's resources are
+    ''' read through a manager that hands out one image per name, so a shown arrow is known by its name.
+    ''' </summary>
+    Private Class OneImagePerName
+        Inherits Resources.ResourceManager
+        Private ReadOnly images As New Dictionary(Of String, Object)
+        Public Sub New()
+            MyBase.New("PrinoNex.Resources", GetType(frmCotes).Assembly)
+        End Sub
+        Public Overrides Function GetObject(ByVal name As String, ByVal culture As Globalization.CultureInfo) As Object
+            If Not images.ContainsKey(name) Then images(name) = MyBase.GetObject(name, culture)
+            Return images(name)
+        End Function
+    End Class
+
+    Shared Sub New()
+        GetType(PrinoNex.My.Resources.Resources).GetField("resourceMan", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).SetValue(Nothing, New OneImagePerName)
+    End Sub
+
     ' The odds window as the sports-news menu opens it, on the shipped day, with no earlier download.
     Private Shared Function Ouvre() As frmCotes
         For Each f As String In Directory.GetFiles(Application.UserAppDataPath).Where(Function(n) n.Contains("_Odds_") OrElse n.EndsWith("ms.xml"))
@@ -39,10 +59,8 @@ Public Class CotesTests
 
     ' "U" or "D" for the up and down arrows, "-" for any other tile.
     Private Shared Function Sens(ByVal img As Object) As String
-        For Each fleche In {New KeyValuePair(Of String, Bitmap)("U", PrinoNex.My.Resources.Resources._23x8up), New KeyValuePair(Of String, Bitmap)("D", PrinoNex.My.Resources.Resources._23x8down)}
-            Dim b As Bitmap = CType(img, Bitmap)
-            If b.Size = fleche.Value.Size AndAlso Enumerable.Range(0, b.Width * b.Height).All(Function(i) b.GetPixel(i Mod b.Width, i \ b.Width) = fleche.Value.GetPixel(i Mod b.Width, i \ b.Width)) Then Return fleche.Key
-        Next
+        If img Is PrinoNex.My.Resources.Resources._23x8up Then Return "U"
+        If img Is PrinoNex.My.Resources.Resources._23x8down Then Return "D"
         Return "-"
     End Function
 
