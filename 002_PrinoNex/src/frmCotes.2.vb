@@ -4,8 +4,7 @@ Partial Public Class frmCotes
 #Region "-------------- dtpDateCotes_CloseUp ------------------"
 
     ''' <summary>
-    ''' Runs only when the drop-down calendar closes. A date typed into the picker's fields does not
-    ''' raise CloseUp, so none of this reset happens then.
+    ''' Runs when the drop-down calendar closes and, from Load on, when the picker's date changes.
     ''' </summary>
     Private Sub dtpDateCotes_CloseUp(sender As Object, e As EventArgs) Handles dtpDateCotes.CloseUp
 

@@ -33,6 +33,9 @@ Partial Public Class frmCotes
       titles = "'1;X;2;1;;X;;2;;" & If(rbtINT.Checked, "Dom;;Ext;;1X;;X2;;", "") & "Dom;;Distribution;Ext;;Distribution;1X;Distribution 1;Distribution X;X2;Distribution X;Distribution 2;"
 
     End If
+    ' The monthly report keeps the positions InitIndex gave it (idxAve1 is 4 + the offset), and
+    ' each row is read at its own sport's layout, shifted by decal as the sort does.
+    If blnRM Then optionalColCount = idxAve1 - 4
 
     ' All offsets shift together. For example, idxBest1 is 7 for most sports and 13 for
     ' basketball, and idxHA is 32 or 38.
@@ -145,10 +148,12 @@ Partial Public Class frmCotes
 
         jsonAr = TryCast(drc.Tag, String()())
         drm = jsonAr(0)
+        Dim spt As String = If(blnRM, drm(0).ToUpper, currentSport)
+        Dim decal As Integer = If(blnRM, If(spt = "BASKETBALL", 6, 0) + 6 - idxAve1, 0)
         idxOU = 0
         ' This finds the OVERUNDER marker that ends the handicap section. If the marker is absent,
         ' idxOU stays 0 and no handicap block is read.
-        For zz As Integer = idxHA To drm.GetUpperBound(0)
+        For zz As Integer = idxHA + decal To drm.GetUpperBound(0)
           If drm(zz) = "OVERUNDER" Then
             idxOU = zz
             Exit For
@@ -157,7 +162,7 @@ Partial Public Class frmCotes
 
         If rbtINT.Checked Then
           'HA
-          For i As Integer = idxHA To idxOU - 5 Step 5
+          For i As Integer = idxHA + decal To idxOU - 5 Step 5
             If htOpened.ContainsKey(drm(i)) Then
               ' The key starts with i as three digits so the SortedList keeps array order. For
               ' example, i=33 gives "033 HA …", and Substring(4) later strips "033 ".
@@ -175,7 +180,7 @@ Partial Public Class frmCotes
         Dim limit As Integer = drm.GetUpperBound(0) - 5
 
         'OU 
-        If currentSport = "HOCKEY" OrElse currentSport = "HANDBALL" Then
+        If spt = "HOCKEY" OrElse spt = "HANDBALL" Then
           ' For these sports the over/under section ends at a HOMEAWAY marker. The rows must
           ' contain it, or limit+7 and limit+9 fall past the array end.
           For i As Integer = idxOU To drm.GetUpperBound(0) Step 5
@@ -186,17 +191,17 @@ Partial Public Class frmCotes
           Next
           ' This keeps the fields at marker+2 and marker+4. They replace the DNB bookmaker names
           ' for these sports when the cells are written.
-          htOpened1.Add(drm(0) & drm(1), drm(limit + 7) & "|" & drm(limit + 9))
+          htOpened1.Add(drm(0) & drm(1) & drm(idxMatch), drm(limit + 7) & "|" & drm(limit + 9))
         End If
 
         For i As Integer = idxOU To limit Step 5
           sortedListOU.Add(i.ToString("000") & " Over " & drm(i) & ";;Under " & drm(i) & ";;", drm(i + 1) & ";" & drm(i + 2) & ";'" & drm(i + 3) & ";" & drm(i + 4) & ";")
         Next
 
-        ' The key is the first two fields of the row. A repeated pair would make Add throw, here
-        ' and in htOpened1.
-        htColCpteSub2HA.Add(drm(0) & drm(1), sortedListHA)
-        htColCpteSub2.Add(drm(0) & drm(1), sortedListOU)
+        ' The key is the first two fields of the row and the match (the sport and the day lead a
+        ' monthly row). A repeated key would make Add throw, here and in htOpened1.
+        htColCpteSub2HA.Add(drm(0) & drm(1) & drm(idxMatch), sortedListHA)
+        htColCpteSub2.Add(drm(0) & drm(1) & drm(idxMatch), sortedListOU)
       End If
     Next
     ' idxHA is shared with the sort, so it is set back after the scan.
@@ -204,7 +209,7 @@ Partial Public Class frmCotes
 
     Dim sb As New StringBuilder
 
-    sb.Append(dgvTitles.Columns("col1").HeaderText & ";;")
+    sb.Append(dgvTitles.Columns("col1").HeaderText & If(blnRM, ";;;", ";;"))
     sb.Append(dgvTitles.Columns("colAverage").HeaderText & ";;;")
     If dgvTitles.Columns("colAveHA").Visible Then sb.Append(dgvTitles.Columns("colAveHA").HeaderText & ";;")
     sb.Append(dgvTitles.Columns("colBest").HeaderText & ";;;;;;")
@@ -223,13 +228,16 @@ Partial Public Class frmCotes
         Dim jsonAr As String()()
         Dim matchList As SortedList
         jsonAr = TryCast(drc.Tag, String()())
+        Dim spt As String = If(blnRM, jsonAr(0)(0).ToUpper, currentSport)
+        Dim decal As Integer = If(blnRM, If(spt = "BASKETBALL", 6, 0) + 6 - idxAve1, 0)
 
-        ' The team names (fields 2 and 3) lead the per-match header line.
-        sb.Append(jsonAr(0)(2) & ";")
-        sb.Append(jsonAr(0)(3) & ";")
+        ' The country and league lead the per-match header line, after the sport in a monthly
+        ' report, as the grid's header rows show them.
+        sb.Append(If(blnRM, spt & ";", "") & jsonAr(0)(idxCountry) & ";")
+        sb.Append(jsonAr(0)(idxLeague) & ";")
         sb.Append(titles)
 
-        Dim key As String = jsonAr(0)(0) & jsonAr(0)(1)
+        Dim key As String = jsonAr(0)(0) & jsonAr(0)(1) & jsonAr(0)(idxMatch)
 
         ' When international mode is off the HA list is empty, so no HA headers are written, which
         ' matches the missing HA values below.
@@ -251,39 +259,39 @@ Partial Public Class frmCotes
             ' wins.
             Select Case dtc.ColumnIndex
               Case idxColBO1
-                sb.Append(dtc.Value.ToString & ";" & jsonAr(0)(idxBestBmk1) & ";")
+                sb.Append(dtc.Value.ToString & ";" & jsonAr(0)(idxBestBmk1 + decal) & ";")
               Case idxColBOX
-                sb.Append(dtc.Value.ToString & ";" & jsonAr(0)(idxBestBmkX) & ";")
+                sb.Append(dtc.Value.ToString & ";" & jsonAr(0)(idxBestBmkX + decal) & ";")
               Case idxColBO2
-                sb.Append(dtc.Value.ToString & ";" & jsonAr(0)(idxBestBmk2) & ";")
+                sb.Append(dtc.Value.ToString & ";" & jsonAr(0)(idxBestBmk2 + decal) & ";")
               Case idxColDNBDom
-                If currentSport = "HOCKEY" OrElse currentSport = "HANDBALL" Then
+                If spt = "HOCKEY" OrElse spt = "HANDBALL" Then
                   sb.Append(dtc.Value.ToString & ";" & Split(htOpened1(key).ToString, "|")(0) & ";")
                 Else
 
-                  sb.Append(dtc.Value.ToString & ";" & jsonAr(0)(If(currentSport = "BASKETBALL", idxBHABmk1, idxDNBBmk1)) & ";")
+                  sb.Append(dtc.Value.ToString & ";" & jsonAr(0)(If(spt = "BASKETBALL", idxBHABmk1, idxDNBBmk1 + decal)) & ";")
                 End If
               Case idxColDNBExt
-                If currentSport = "HOCKEY" OrElse currentSport = "HANDBALL" Then
+                If spt = "HOCKEY" OrElse spt = "HANDBALL" Then
                   sb.Append(dtc.Value.ToString & ";" & Split(htOpened1(key).ToString, "|")(1) & ";")
                 Else
-                  sb.Append(dtc.Value.ToString & ";" & jsonAr(0)(If(currentSport = "BASKETBALL", idxBHABmk2, idxDNBBmk2)) & ";")
+                  sb.Append(dtc.Value.ToString & ";" & jsonAr(0)(If(spt = "BASKETBALL", idxBHABmk2, idxDNBBmk2 + decal)) & ";")
                 End If
 
               Case idxColDNBODom
                 ' The own DNB cell is followed by the best 1 and X bookmakers joined with "-",
                 ' then the field two places after idxDNBown1.
-                sb.Append(dtc.Value.ToString & ";" & jsonAr(0)(idxBestBmk1) & "-" & jsonAr(0)(idxBestBmkX) & ";" & jsonAr(0)(idxDNBown1 + 2) & ";")
+                sb.Append(dtc.Value.ToString & ";" & jsonAr(0)(idxBestBmk1 + decal) & "-" & jsonAr(0)(idxBestBmkX + decal) & ";" & jsonAr(0)(idxDNBown1 + 2 + decal) & ";")
               Case idxColDNBOExt
-                sb.Append(dtc.Value.ToString & ";" & jsonAr(0)(idxBestBmk2) & "-" & jsonAr(0)(idxBestBmkX) & ";" & jsonAr(0)(idxDNBown2 + 2) & ";")
+                sb.Append(dtc.Value.ToString & ";" & jsonAr(0)(idxBestBmk2 + decal) & "-" & jsonAr(0)(idxBestBmkX + decal) & ";" & jsonAr(0)(idxDNBown2 + 2 + decal) & ";")
               Case idxColDC1X
-                sb.Append(dtc.Value.ToString & ";" & jsonAr(0)(idxDCBmk1X) & ";")
+                sb.Append(dtc.Value.ToString & ";" & jsonAr(0)(idxDCBmk1X + decal) & ";")
               Case idxColDCX2
-                sb.Append(dtc.Value.ToString & ";" & jsonAr(0)(idxDCBmkX2) & ";")
+                sb.Append(dtc.Value.ToString & ";" & jsonAr(0)(idxDCBmkX2 + decal) & ";")
               Case idxColDCO1X
-                sb.Append(dtc.Value.ToString & ";'" & jsonAr(0)(idxDCown1XDist1) & ";" & jsonAr(0)(idxDCown1XDistX) & ";")
+                sb.Append(dtc.Value.ToString & ";'" & jsonAr(0)(idxDCown1XDist1 + decal) & ";" & jsonAr(0)(idxDCown1XDistX + decal) & ";")
               Case idxColDCOX2
-                sb.Append(dtc.Value.ToString & ";'" & jsonAr(0)(idxDCownX2DistX) & ";" & jsonAr(0)(idxDCownX2Dist2) & ";")
+                sb.Append(dtc.Value.ToString & ";'" & jsonAr(0)(idxDCownX2DistX + decal) & ";" & jsonAr(0)(idxDCownX2Dist2 + decal) & ";")
               ' These columns write nothing here, because their handicap and over/under values are
               ' appended from the sorted lists after the cells.
               Case idxColHAm, _
@@ -374,6 +382,9 @@ Partial Public Class frmCotes
     ' dates stay viewable without a subscription.
     dtpDateCotes.Value = Today
     currentDateValue = dtpDateCotes.Value
+    ' Mono raises no CloseUp, only ValueChanged: a pick is taken on either. The handler is added
+    ' here, after the designer's value and this one, which are no pick.
+    AddHandler dtpDateCotes.ValueChanged, AddressOf dtpDateCotes_CloseUp
 
     lblNbMatchs.Text = String.Empty
 
@@ -499,6 +510,9 @@ Partial Public Class frmCotes
 
     tt = Nothing
     tSurebet = Nothing
+    ' As in the other report windows; Mono raises no bgw.Disposed, so cancelBgw is set here too.
+    bgw.Dispose()
+    cancelBgw = True
     htBmkLinks = Nothing
   End Sub
 

@@ -135,9 +135,10 @@ Partial Public Class frmCotes
             ' This reads nomFichierRM, which DoWork wrote. The completed event is raised only
             ' after DoWork has returned.
             AfficheDonnees(Application.UserAppDataPath & "\" & nomFichierRM, "")
-            tmrRM.Stop()
-            lblChargement.Visible = False
         End If
+        ' A failed download stops the dots and hides the loading text too.
+        tmrRM.Stop()
+        lblChargement.Visible = False
     End Sub
 
 #End Region

@@ -85,6 +85,13 @@ Public Class frmMain
     Private Sub btnAfficherRM_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAfficherRM.Click
         Dim mois As String = (cboMois.SelectedIndex + 1).ToString("00")
         Dim annee As String = nudAnnee.Value.ToString("0000")
+        ' International reports need the location attestation, as the daily lists do.
+        If rbtINT.Checked AndAlso Not (My.Settings.InternationalLocationAttestation AndAlso My.Settings.SaveInternationalLocationAttestation) Then
+            Dim frmCheckInt As New frmCheck
+            frmCheckInt.curUser = curUser
+            frmCheckInt.showPanel(False)
+            If frmCheckInt.ShowDialog(Me) <> DialogResult.OK Then Exit Sub
+        End If
         Select Case cboRapport.SelectedIndex
             Case 0 'Surebets
                 Dim frm As New frmCotes

@@ -343,9 +343,10 @@ Public Class frmMatchesEtScores
             My.Settings.LastIdBanniereMatchsEtScores = strBanniereId
         End If
         Me.tt = Nothing
-        ' Disposing raises bgw.Disposed, which sets cancelBgw. A download still running then shows
-        ' no error and its completion displays nothing.
+        ' Disposing raises bgw.Disposed, which sets cancelBgw (Mono raises none, so it is set here
+        ' too). A download still running then shows no error and its completion displays nothing.
         Me.bgw.Dispose()
+        Me.cancelBgw = True
     End Sub
 
 
@@ -623,8 +624,7 @@ Public Class frmMatchesEtScores
     ''' </summary>
     Private Sub bgw_RunWorkerCompleted(ByVal sender As System.Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles bgw.RunWorkerCompleted
         Me.tmrRM.Stop()
-        If Me.cancelBgw Then Exit Sub
-        Me.AfficheDonnees(Application.UserAppDataPath & "\" & Me.nomFichierRM, True)
+        If Not Me.cancelBgw Then Me.AfficheDonnees(Application.UserAppDataPath & "\" & Me.nomFichierRM, True)
         Me.lblChargement.Visible = False
     End Sub
     ''' <summary>

@@ -463,7 +463,9 @@ Public Class frmPronostics
         End If
 
         tt = Nothing
+        ' Mono raises no bgw.Disposed, so cancelBgw is set here too.
         bgw.Dispose()
+        cancelBgw = True
         htBmkLinks = Nothing
     End Sub
 
@@ -734,8 +736,7 @@ Public Class frmPronostics
     End Sub
 
     Private Sub bgw_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles bgw.RunWorkerCompleted
-        If cancelBgw Then Exit Sub
-        AfficheDonnees(Application.UserAppDataPath & "\" & nomFichierRM, True)
+        If Not cancelBgw Then AfficheDonnees(Application.UserAppDataPath & "\" & nomFichierRM, True)
         tmrRM.Stop()
         lblChargement.Visible = False
     End Sub

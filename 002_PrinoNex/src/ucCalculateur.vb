@@ -464,10 +464,9 @@ Public Class ucCalculateur
          If strTexte.StartsWith("-") AndAlso strTexte.Length > 1 Then
             lbl.ForeColor = Color.DarkRed
          Else
-            ' Any non-negative text starting with "0" and the decimal separator is shown as "-".
-            ' In a comma culture that covers "0,00 €" and also "0,50 €" or "0,25 %". Text where a
-            ' symbol comes before the digits never matches.
-            If strTexte.StartsWith("0" & My.Application.Culture.NumberFormat.NumberDecimalSeparator) Then
+            ' A zero value ("0,00 €", "0,00 %") is shown as "-"; "0,50 €" or "0,25 %" stay. Text
+            ' where a symbol comes before the digits never matches.
+            If strTexte.StartsWith("0" & My.Application.Culture.NumberFormat.NumberDecimalSeparator) AndAlso strTexte.IndexOfAny("123456789".ToCharArray) < 0 Then
                lbl.Text = "-"
             End If
 

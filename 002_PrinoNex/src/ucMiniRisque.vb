@@ -145,9 +145,8 @@ Public Class ucMiniRisque
             If lbl.Text.StartsWith("-") AndAlso lbl.Text.Length > 1 Then
                 lbl.ForeColor = Color.DarkRed
             Else
-                ' Any text starting with zero and the decimal separator is replaced by a dash.
-                ' Under a comma culture this covers "0,00 €" and also values such as "0,50 €".
-                If lbl.Text.StartsWith("0" & My.Application.Culture.NumberFormat.NumberDecimalSeparator) Then : lbl.Text = "-" : End If
+                ' A zero value ("0,00 €", "0,00 %") is replaced by a dash; "0,50 €" stays.
+                If lbl.Text.StartsWith("0" & My.Application.Culture.NumberFormat.NumberDecimalSeparator) AndAlso lbl.Text.IndexOfAny("123456789".ToCharArray) < 0 Then : lbl.Text = "-" : End If
                 lbl.ForeColor = SystemColors.ControlText
             End If
         End If

@@ -76,6 +76,11 @@ Public Class CalculatorTests
         Assert.Equal("108,60 € | 8,60 € | 8,60 % | 107,50 € | 7,50 € | 7,50 %", Si(uc, "A"))
         Assert.Equal("108,60 € | 8,60 € | 8,60 % | 108,80 € | 8,80 € | 8,80 %", Si(uc, "B"))
         Assert.Equal("108,60 € | 8,60 € | 8,60 % | 110,40 € | 10,40 € | 10,40 %", Si(uc, "C"))
+
+        ' A profit under 1 € is shown; only a zero one is "-".
+        Saisit(uc, "txtCoteA", "2", "txtCoteB", "3.8", "txtCoteC", "4.4")
+        uc.btnValider.PerformClick()
+        Assert.Equal("100,97 € | 0,97 € | 0,97 % | 100,00 € | - | -", Si(uc, "A"))
     End Sub
 
     <Fact>
@@ -135,7 +140,7 @@ Public Class CalculatorTests
         ' C = 100 × 20,83 / 96,0833 = 21,68, B = (A + C) / 2,2 = 30,67 refunds the total.
         Assert.Equal("45,79 € | 30,67 € | 21,68 € | 98,15 € | 46,00 € | 31,00 € | 22,00 € | 99,00 €", Mises(uc))
         Assert.Equal("114,48 € | 16,34 € | 16,65 % | 115,00 € | 16,00 € | 16,16 %", Si(uc, "A"))
-        Assert.Equal("98,15 € | - | - | 99,20 € | - | -", Si(uc, "B"))
+        Assert.Equal("98,15 € | - | - | 99,20 € | 0,20 € | 0,20 %", Si(uc, "B"))
         Assert.Equal("104,08 € | 5,93 € | 6,04 % | 105,60 € | 6,60 € | 6,67 %", Si(uc, "C"))
     End Sub
 

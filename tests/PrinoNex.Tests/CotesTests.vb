@@ -31,8 +31,7 @@ Public Class CotesTests
         user.initTrace()
         Dim frm As New frmCotes With {.curUser = user}
         frm.Show()
-        frm.dtpDateCotes.Value = New Date(2026, 12, 5)
-        Raise(frm.dtpDateCotes, "OnCloseUp", EventArgs.Empty)
+        frm.dtpDateCotes.Value = New Date(2026, 12, 5) ' Mono raises only ValueChanged
         Return frm
     End Function
 
@@ -185,6 +184,58 @@ Public Class CotesTests
             Clic(frm, Ligne(frm, "Lens - Lille").Index, "colAO1")
             Assert.Equal(1, onglets)
             Assert.DoesNotContain("<CoteSelection>", File.ReadAllText(Path.Combine(Application.UserAppDataPath, "ms.xml")))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub AfterTheTrial_PastOddsLoadAndTodaysAreRefused()
+        Using frm As frmCotes = Ouvre(), drv As New ModalDriver
+            PrinoNex.My.MySettings.Default.DateInstall = Date.Today.AddDays(-31)
+            Tranche(frm, 646, 139)
+            Raise(frm.lblFootball, "OnClick", EventArgs.Empty)
+            Assert.Equal("05/12/2026", frm.dgvTitles.Columns(0).HeaderText)
+            Assert.Equal(4, Matchs(frm).Length)
+
+            frm.dtpDateCotes.Value = Date.Today
+            drv.OnMessageBox()
+            Raise(frm.lblFootball, "OnClick", EventArgs.Empty)
+            Assert.Equal({"MessageBoxForm"}, drv.Seen)
+            Assert.Equal("", frm.dgvTitles.Columns(0).HeaderText)
+            Assert.Empty(Matchs(frm))
+        End Using
+        PrinoNex.My.MySettings.Default.DateInstall = Date.Today
+    End Sub
+
+    <Fact>
+    Public Sub MonthlyReport_ExportsEachShownSurebetOnce_AFailedMonthLeavesNoLoadingText()
+        Dim dossier As String = Path.Combine(Path.GetTempPath(), "prinonex-rm")
+        If Directory.Exists(dossier) Then Directory.Delete(dossier, True)
+        Dim user As New clsUser
+        user.initTrace()
+        Using frm As New frmCotes With {.curUser = user}, drv As New ModalDriver
+            frm.AfficheRM("11", "2026", True)
+            frm.Show()
+            Assert.True(ModalDriver.PumpUntil(Function() frm.dgvCotes.RowCount > 0))
+            drv.OnForm(Of frmExportExcel)(Sub(f)
+                                              f.txtDossier.Text = dossier
+                                              f.btnEnregistrer.PerformClick()
+                                              f.btnAnnuler.PerformClick()
+                                          End Sub)
+            frm.btnExportExcel.PerformClick()
+            Dim lignes() As String = File.ReadAllLines(Directory.GetFiles(dossier).Single())
+            Assert.Equal(4, lignes.Count(Function(l) l.Contains(" - ")))
+            Assert.StartsWith("FOOTBALL;France;Ligue 1;1;X;2;", lignes(1))
+            Assert.StartsWith("sam. 07;21:00;Rennes - Nice;2.44;3.52;3.20;2.60;BETCLIC;3.70;WINAMAX;3.40;UNIBET;1.90;BETCLIC-WINAMAX;73/27;", lignes.Single(Function(l) l.Contains("Rennes")))
+            Assert.StartsWith("BASKETBALL;France;Pro A;1;X;2;", lignes(10))
+            Assert.StartsWith("sam. 14;20:00;Monaco - ASVEL;1.74;16.15;2.54;1.85;BETCLIC;17.00;UNIBET;2.70;WINAMAX;1.74;BETCLIC-UNIBET;94/6;", lignes(11))
+        End Using
+        Using frm As New frmCotes With {.curUser = user}, drv As New ModalDriver
+            drv.OnForm(Of frmMessageBox)(Sub(f) f.Close())
+            frm.AfficheRM("10", "2026", True)
+            frm.Show()
+            Assert.True(ModalDriver.PumpUntil(Function() Not frm.bgw.IsBusy AndAlso drv.Seen.Count > 0))
+            Application.DoEvents()
+            Assert.False(frm.tmrRM.Enabled OrElse frm.lblChargement.Visible)
         End Using
     End Sub
 

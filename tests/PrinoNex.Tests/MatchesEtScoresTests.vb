@@ -117,7 +117,7 @@ Public Class MatchesEtScoresTests
             Assert.True(ModalDriver.PumpUntil(Function() Not frm.bgw.IsBusy))
             Assert.Equal({"frmMessageBox"}, drv.Seen)
             Assert.Equal(0, frm.dgvMatchesEtScores.RowCount)
-            Assert.False(frm.tmrRM.Enabled)
+            Assert.False(frm.tmrRM.Enabled OrElse frm.lblChargement.Visible)
         End Using
     End Sub
 

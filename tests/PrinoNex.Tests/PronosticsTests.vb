@@ -194,6 +194,15 @@ Public Class PronosticsTests
             frm.btnResultats.PerformClick()
             Dim res As frmResultats = Application.OpenForms.OfType(Of frmResultats).Single()
             Assert.Equal({"59", "28", "4", "27"}, {res.lblValeurNbPronostics.Text, res.lblValeurGagnantToutesCategories.Text, res.lblValeurRembourseToutesCategories.Text, res.lblValeurPerdantToutesCategories.Text})
+
+            ' A month without a report says so and leaves no loading text.
+            Dim vide As New frmPronostics With {.curUser = user}
+            drv.OnForm(Of frmMessageBox)(Sub(f) f.Close())
+            vide.AfficheRM("DNB", "10", "2026", True)
+            vide.Show()
+            Assert.True(ModalDriver.PumpUntil(Function() Not vide.bgw.IsBusy AndAlso drv.Seen.Count > 0))
+            Application.DoEvents()
+            Assert.False(vide.tmrRM.Enabled OrElse vide.lblChargement.Visible)
         End Using
     End Sub
 

@@ -65,8 +65,37 @@ Public Class StartTests
             main.btnVersion.PerformClick()
             Assert.Equal({"frmActivationKey", "frmCheck", "frmCompte", "frmConnexion", "frmConditionsUtilisations", "frmMessageBox"}, drv.Seen)
             Assert.Single(Application.OpenForms.OfType(Of frmContainer))
+
+            ' An International monthly report asks for the territory first: refused, no report;
+            ' given and saved, the report opens, and the next one asks nothing.
+            PrinoNex.My.MySettings.Default.InternationalLocationAttestation = False
+            main.rbtINT.Checked = True
+            main.cboMois.SelectedIndex = 10
+            main.nudAnnee.Value = 2026
+            drv.OnForm(Of frmCheck)(Sub(f) f.Close())
+            main.btnAfficherRM.PerformClick()
+            Assert.Empty(Application.OpenForms.OfType(Of frmCotes))
+            drv.OnForm(Of frmCheck)(Sub(f)
+                                        f.chkAttest.Checked = True
+                                        f.chkSaveAttest.Checked = True
+                                        ModalDriver.Click(f.lblContinue)
+                                    End Sub)
+            main.btnAfficherRM.PerformClick()
+            Dim rapport As frmCotes = Application.OpenForms.OfType(Of frmCotes).Single()
+            Assert.True(ModalDriver.PumpUntil(Function() rapport.dgvCotes.RowCount > 0))
+            main.btnAfficherRM.PerformClick()
+            Dim suivant As frmCotes = Application.OpenForms.OfType(Of frmCotes).Last()
+            Assert.NotSame(rapport, suivant)
+            Assert.Equal(8, drv.Seen.Count)
+            ' Closed while it downloads, a report shows nothing more.
+            drv.OnMessageBox()
+            suivant.Close()
+            Assert.True(ModalDriver.PumpUntil(Function() Not suivant.bgw.IsBusy))
+            Assert.Equal(8, drv.Seen.Count)
             main.Close()
         End Using
+        PrinoNex.My.MySettings.Default.SaveInternationalLocationAttestation = False
+        PrinoNex.My.MySettings.Default.InternationalLocationAttestation = False
     End Sub
 
     <Fact>
