@@ -24,13 +24,13 @@ Partial Public Class frmCotes
     Dim htColCpteSub2HA As Hashtable
     Dim idxColBO1, idxColBO2, idxColBOX, idxColDC1X, idxColDCO1X, idxColDCOX2, idxColDCX2, idxColDNBDom, idxColDNBExt, idxColDNBODom, idxColDNBOExt, idxColHAm, idxColHAp, idxColO, idxColU, idxDCown1XDist1, idxDCownX2DistX, idxDCown1XDistX, idxDCownX2Dist2 As Integer
     ' These are the per-match header cells after the two team names. The bookmaker DNB and
-    ' double-chance pairs appear only in international mode, to match the columns written for each
-    ' row.
-    Dim titles As String = "1;X;2;1;;X;;2;;" & If(rbtINT.Checked, "Dom;;Ext;;1X;;X2;;", "") & "Dom;;Distribution;Ext;;Distribution;1X;Distribution 1;Distribution X;X2;Distribution X;Distribution 2;"
+    ' double-chance pairs appear only where their columns show (international mode, not the monthly
+    ' report), to match the columns written for each row.
+    Dim titles As String = "1;X;2;1;;X;;2;;" & If(dgvCotes.Columns("colDNBDom").Visible, "Dom;;Ext;;1X;;X2;;", "") & "Dom;;Distribution;Ext;;Distribution;1X;Distribution 1;Distribution X;X2;Distribution X;Distribution 2;"
 
     If currentSport = "BASKETBALL" Then
       optionalColCount = 6
-      titles = "'1;X;2;1;;X;;2;;" & If(rbtINT.Checked, "Dom;;Ext;;1X;;X2;;", "") & "Dom;;Distribution;Ext;;Distribution;1X;Distribution 1;Distribution X;X2;Distribution X;Distribution 2;"
+      titles = "'1;X;2;1;;X;;2;;" & If(dgvCotes.Columns("colDNBDom").Visible, "Dom;;Ext;;1X;;X2;;", "") & "Dom;;Distribution;Ext;;Distribution;1X;Distribution 1;Distribution X;X2;Distribution X;Distribution 2;"
 
     End If
     ' The monthly report keeps the positions InitIndex gave it (idxAve1 is 4 + the offset), and
@@ -213,7 +213,7 @@ Partial Public Class frmCotes
     sb.Append(dgvTitles.Columns("colAverage").HeaderText & ";;;")
     If dgvTitles.Columns("colAveHA").Visible Then sb.Append(dgvTitles.Columns("colAveHA").HeaderText & ";;")
     sb.Append(dgvTitles.Columns("colBest").HeaderText & ";;;;;;")
-    If rbtINT.Checked Then
+    If dgvTitles.Columns("colDNBBooks").Visible Then
       sb.Append(dgvTitles.Columns("colDNBBooks").HeaderText & ";;;;")
       sb.Append(dgvTitles.Columns("colDC").HeaderText & ";;;;")
     End If

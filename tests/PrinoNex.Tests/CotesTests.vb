@@ -56,6 +56,19 @@ Public Class CotesTests
         Raise(frm.dgvCotes, "OnCellClick", New DataGridViewCellEventArgs(frm.dgvCotes.Columns(colonne).Index, row))
     End Sub
 
+    ' Saves the grid through the export window into an empty folder and reads the file back.
+    Private Shared Function Exporte(ByVal frm As frmCotes, ByVal drv As ModalDriver) As String()
+        Dim dossier As String = Path.Combine(Path.GetTempPath(), "prinonex-rm")
+        If Directory.Exists(dossier) Then Directory.Delete(dossier, True)
+        drv.OnForm(Of frmExportExcel)(Sub(f)
+                                          f.txtDossier.Text = dossier
+                                          f.btnEnregistrer.PerformClick()
+                                          f.btnAnnuler.PerformClick()
+                                      End Sub)
+        frm.btnExportExcel.PerformClick()
+        Return File.ReadAllLines(Directory.GetFiles(dossier).Single())
+    End Function
+
     ' "U" or "D" for the up and down arrows, "-" for any other tile.
     Private Shared Function Sens(ByVal img As Object) As String
         If img Is PrinoNex.My.Resources.Resources._23x8up Then Return "U"
@@ -208,21 +221,13 @@ Public Class CotesTests
 
     <Fact>
     Public Sub MonthlyReport_ExportsEachShownSurebetOnce_AFailedMonthLeavesNoLoadingText()
-        Dim dossier As String = Path.Combine(Path.GetTempPath(), "prinonex-rm")
-        If Directory.Exists(dossier) Then Directory.Delete(dossier, True)
         Dim user As New clsUser
         user.initTrace()
         Using frm As New frmCotes With {.curUser = user}, drv As New ModalDriver
             frm.AfficheRM("11", "2026", True)
             frm.Show()
             Assert.True(ModalDriver.PumpUntil(Function() frm.dgvCotes.RowCount > 0))
-            drv.OnForm(Of frmExportExcel)(Sub(f)
-                                              f.txtDossier.Text = dossier
-                                              f.btnEnregistrer.PerformClick()
-                                              f.btnAnnuler.PerformClick()
-                                          End Sub)
-            frm.btnExportExcel.PerformClick()
-            Dim lignes() As String = File.ReadAllLines(Directory.GetFiles(dossier).Single())
+            Dim lignes() As String = Exporte(frm, drv)
             Assert.Equal(4, lignes.Count(Function(l) l.Contains(" - ")))
             Assert.StartsWith("FOOTBALL;France;Ligue 1;1;X;2;", lignes(1))
             Assert.StartsWith("sam. 07;21:00;Rennes - Nice;2.44;3.52;3.20;2.60;BETCLIC;3.70;WINAMAX;3.40;UNIBET;1.90;BETCLIC-WINAMAX;73/27;", lignes.Single(Function(l) l.Contains("Rennes")))
@@ -251,6 +256,10 @@ Public Class CotesTests
             Assert.Equal({"20:00 Arsenal - Chelsea", "21:00 Real Madrid - Getafe", "20:45 Real Madrid - Olympiacos", "02:00 Knicks - Heat"}, Matchs(frm))
             Assert.Equal({"dim. 08", "FOOTBALL", "BASKETBALL"}, {Ligne(frm, "Arsenal - Chelsea").Cells("colSportJour").Value, frm.dgvCotes.Rows(1).Cells("colSportJour").Value, frm.dgvCotes.Rows(11).Cells("colSportJour").Value})
             Assert.Equal("1.93", Ligne(frm, "Arsenal - Chelsea").Cells("colDNBDom").Value)
+            ' The export's titles follow the report's columns, without the bookmakers' DNB and DC.
+            Dim lignes() As String = Exporte(frm, drv)
+            Assert.StartsWith("FOOTBALL;England;Premier League;1;X;2;1;;X;;2;;Dom;;Distribution;", lignes(1))
+            Assert.StartsWith("dim. 08;20:00;Arsenal - Chelsea;2.54;3.61;3.01;2.70;BET365;3.80;PINNACLE;3.20;BWIN;1.99;", lignes(2))
 
             Clic(frm, 1, "colAO1")
             Assert.Equal({"20:00 Arsenal - Chelsea", "02:00 Knicks - Heat", "20:45 Real Madrid - Olympiacos", "21:00 Real Madrid - Getafe"}, Matchs(frm))
