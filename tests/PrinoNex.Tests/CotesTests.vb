@@ -204,13 +204,13 @@ Public Class CotesTests
     Public Sub AfterTheTrial_PastOddsLoadAndTodaysAreRefused()
         Using frm As frmCotes = Ouvre(), drv As New ModalDriver
             PrinoNex.My.MySettings.Default.DateInstall = Date.Today.AddDays(-31)
+            drv.OnMessageBox() ' the one refusal
             Tranche(frm, 646, 139)
             Raise(frm.lblFootball, "OnClick", EventArgs.Empty)
             Assert.Equal("05/12/2026", frm.dgvTitles.Columns(0).HeaderText)
             Assert.Equal(4, Matchs(frm).Length)
 
             frm.dtpDateCotes.Value = Date.Today
-            drv.OnMessageBox()
             Raise(frm.lblFootball, "OnClick", EventArgs.Empty)
             Assert.Equal({"MessageBoxForm"}, drv.Seen)
             Assert.Equal("", frm.dgvTitles.Columns(0).HeaderText)
