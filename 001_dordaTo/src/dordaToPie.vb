@@ -63,26 +63,26 @@ Public Class dordaToPie
             .Series("sr1").Points.Clear()
             ' The values are scaled to 360, but the pie draws each slice as its share of the sum
             ' of all points. For example, nbG=3 and nbP=1 give 270 and 90. With nbG+nbP = 0 the
-            ' division yields NaN.
-            .Series("sr1").Points.AddY(nbG * 360 / (nbG + nbP))
-            .Series("sr1").Points.AddY(nbP * 360 / (nbG + nbP))
+            ' divisor is taken as 1, so the values are 0.
+            .Series("sr1").Points.AddY(nbG * 360 / Math.Max(1, nbG + nbP))
+            .Series("sr1").Points.AddY(nbP * 360 / Math.Max(1, nbG + nbP))
             If typeProno = "DNB" Then
                 ' For DNB this third slice shares the same pie, so all three slices shrink
                 ' relative to one another.
-                .Series("sr1").Points.AddY((nbG + nbR) * 360 / (nbG + nbR + nbP))
+                .Series("sr1").Points.AddY((nbG + nbR) * 360 / Math.Max(1, nbG + nbR + nbP))
             End If
 
             .Series("sr1").Points(0).LegendText = "Gagnants"
             ' Math.Round rounds halves to even, so 2.5 becomes 2. Each label is rounded on its
             ' own, so the labels need not add up to 100%.
-            .Series("sr1").Points(0).Label = (Math.Round(nbG * 100 / (nbG + nbP))).ToString + "%"
+            .Series("sr1").Points(0).Label = (Math.Round(nbG * 100 / Math.Max(1, nbG + nbP))).ToString + "%"
 
             .Series("sr1").Points(1).LegendText = "Perdants"
-            .Series("sr1").Points(1).Label = (Math.Round(nbP * 100 / (nbG + nbP))).ToString + "%"
+            .Series("sr1").Points(1).Label = (Math.Round(nbP * 100 / Math.Max(1, nbG + nbP))).ToString + "%"
 
             If typeProno = "DNB" Then
                 .Series("sr1").Points(2).LegendText = "Global"
-                .Series("sr1").Points(2).Label = (Math.Round((nbG + nbR) * 100 / (nbG + nbP + nbR))).ToString + "%"
+                .Series("sr1").Points(2).Label = (Math.Round((nbG + nbR) * 100 / Math.Max(1, nbG + nbP + nbR))).ToString + "%"
             End If
 
             Dim Legend As New Legend()
