@@ -34,12 +34,15 @@ Public Class TransparentButton
 
         Dim tmpPoints As Rectangle = mPoints
 
-        Dim p As New Pen(Color.Black)
-        p.Width = 2
-        pevent.Graphics.DrawRectangle(p, tmpPoints)
+        Using p As New Pen(Color.Black)
+            p.Width = 2
+            pevent.Graphics.DrawRectangle(p, tmpPoints)
+        End Using
         ' Alpha 40 of 255 is about 16 percent opacity, and the tint is filled after the outline,
         ' so it covers the outline too.
-        pevent.Graphics.FillRectangle(New SolidBrush(Color.FromArgb(40, Color.DarkBlue)), tmpPoints)
+        Using b As New SolidBrush(Color.FromArgb(40, Color.DarkBlue))
+            pevent.Graphics.FillRectangle(b, tmpPoints)
+        End Using
 
     End Sub
     Protected Overrides Sub OnResize(ByVal e As System.EventArgs)
