@@ -53,12 +53,15 @@ Public Class TransparentButton2
 
         pevent.Graphics.SmoothingMode = SmoothingMode.AntiAlias
 
-        Dim p As New Pen(mCol)
-        p.Width = 3
-        ' The tint is filled before the path is stroked, so the 3-pixel outline stays on top of
-        ' it.
-        pevent.Graphics.FillRegion(New SolidBrush(mregionBackColor), New Region(mPoints))
-        pevent.Graphics.DrawPath(p, mPoints)
+        Using p As New Pen(mCol)
+            p.Width = 3
+            ' The tint is filled before the path is stroked, so the 3-pixel outline stays on top
+            ' of it.
+            Using b As New SolidBrush(mregionBackColor), r As New Region(mPoints)
+                pevent.Graphics.FillRegion(b, r)
+            End Using
+            pevent.Graphics.DrawPath(p, mPoints)
+        End Using
     End Sub
     Protected Overrides Sub OnResize(ByVal e As System.EventArgs)
         Height = Width
