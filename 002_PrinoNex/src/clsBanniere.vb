@@ -39,7 +39,7 @@ Public Class clsBanniere
 
       Try
         ' A local image already shown is kept.
-        If pcb.Tag.ToString = "LOADED" Then
+        If pcb.Tag IsNot Nothing AndAlso pcb.Tag.ToString = "LOADED" Then
           Exit Sub
         End If
 
