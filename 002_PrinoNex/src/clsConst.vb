@@ -24,7 +24,9 @@ Public Class clsConst
         Dim mPath As Drawing2D.GraphicsPath = DefineRoundedRectangle(x, y, width, height, radius)
 
         If col1 <> Nothing AndAlso col2 <> Nothing Then
-            g.FillRegion(New Drawing2D.LinearGradientBrush(mPath.GetBounds(), col1, col2, Drawing2D.LinearGradientMode.Vertical), New Region(mPath))
+            Using br As New Drawing2D.LinearGradientBrush(mPath.GetBounds(), col1, col2, Drawing2D.LinearGradientMode.Vertical), rgn As New Region(mPath)
+                g.FillRegion(br, rgn)
+            End Using
         End If
 
         g.DrawPath(p, mPath)
@@ -169,7 +171,7 @@ Public Class clsConst
                 If listVersions.Length > 0 Then
                     Dim strVersion As String = listVersions(1)
                     Dim newVer As String = strVersion.Substring(0, strVersion.Length - 4)
-                    If newVer > My.Application.Info.Version.ToString Then
+                    If New Version(newVer) > My.Application.Info.Version Then
                         Dim setupFileName As String = "PrinoNex_setup.msi"
                         If Environment.OSVersion.Platform = PlatformID.Win32Windows Then
                             setupFileName = "PrinoNex_setupW98.exe"
