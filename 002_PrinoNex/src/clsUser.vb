@@ -69,10 +69,14 @@ Public Class clsUser
 
     End Function
 
+    Private Shared Function encodeValeur(ByVal valeur As String) As String
+        Return Uri.EscapeDataString(If(valeur, String.Empty))
+    End Function
+
     Public Function postData() As String
 
         Dim accessData As String = "site_id=20" + "&"
-        accessData = accessData + "login=" + userLogin + "&"
+        accessData = accessData + "login=" + encodeValeur(userLogin) + "&"
         If Not String.IsNullOrEmpty(userPasswordSHA1) Then
             accessData = accessData + "password=" + userPasswordSHA1 + "&"
         Else
@@ -335,18 +339,18 @@ Public Class clsUser
             Select Case request(0)
                 Case "MKT"
                     StatUrl = StatUrl + "updMKT.php?machineid=" + licenseKey + "&machineip=" + strIP + ""
-                    StatUrl = StatUrl + "&compteut=" + userLogin + ""
-                    StatUrl = StatUrl + "&fonction=" + request(1) + ""
-                    StatUrl = StatUrl + "&sport=" + request(2) + ""
-                    StatUrl = StatUrl + "&contexte=" + request(3) + ""
+                    StatUrl = StatUrl + "&compteut=" + encodeValeur(userLogin) + ""
+                    StatUrl = StatUrl + "&fonction=" + encodeValeur(request(1)) + ""
+                    StatUrl = StatUrl + "&sport=" + encodeValeur(request(2)) + ""
+                    StatUrl = StatUrl + "&contexte=" + encodeValeur(request(3)) + ""
                 Case "LEGAL"
                     StatUrl = StatUrl + "updLEG.php?machineid=" + licenseKey + "&machineip=" + strIP + ""
-                    StatUrl = StatUrl + "&compteut=" + userLogin + ""
+                    StatUrl = StatUrl + "&compteut=" + encodeValeur(userLogin) + ""
                     If request(1) = "AGE" Then
-                        StatUrl = StatUrl + "&datnais=" + request(2) + ""
-                        StatUrl = StatUrl + "&adrmail=" + request(3) + ""
-                        StatUrl = StatUrl + "&nom=" + request(4) + ""
-                        StatUrl = StatUrl + "&prenom=" + request(5) + ""
+                        StatUrl = StatUrl + "&datnais=" + encodeValeur(request(2)) + ""
+                        StatUrl = StatUrl + "&adrmail=" + encodeValeur(request(3)) + ""
+                        StatUrl = StatUrl + "&nom=" + encodeValeur(request(4)) + ""
+                        StatUrl = StatUrl + "&prenom=" + encodeValeur(request(5)) + ""
                         StatUrl = StatUrl + "&attest="
                     Else
                         StatUrl = StatUrl + "&datnais="
