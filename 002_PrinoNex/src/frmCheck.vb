@@ -63,7 +63,9 @@ Public Class frmCheck
         Const border As Integer = 3
         With lblContinue
             ' Must match the region given to btnContinue in the constructor.
-            clsConst.DrawRoundedRectangle(e.Graphics, New Pen(Color.Gold, 2), .Left - 2 * border, .Top - border, .Width + 4 * border, 20, 10, Color.WhiteSmoke, Color.DarkOrange)
+            Using goldPen As New Pen(Color.Gold, 2)
+                clsConst.DrawRoundedRectangle(e.Graphics, goldPen, .Left - 2 * border, .Top - border, .Width + 4 * border, 20, 10, Color.WhiteSmoke, Color.DarkOrange)
+            End Using
         End With
     End Sub
     Public Sub New()
