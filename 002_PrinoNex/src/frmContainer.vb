@@ -152,6 +152,8 @@ Public Class frmContainer
         wbAds.Top = pcbAdv.Top
         Me.Height = pcbAdv.Top + pcbAdv.Height + mLowMargin + (Me.Height - Me.ClientSize.Height)
 
+        Me.ResumeLayout()
+
         Call Me.CenterToScreen()
 
         mCurrentControl.Select()
