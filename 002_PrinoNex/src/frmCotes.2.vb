@@ -9,20 +9,22 @@ Partial Public Class frmCotes
     Private Sub dtpDateCotes_CloseUp(sender As Object, e As EventArgs) Handles dtpDateCotes.CloseUp
 
         currentDateValue = dtpDateCotes.Value
-        lbl01h.Visible = (dtpDateCotes.Value <= Date.Now.Date)
-        lbl06h.Visible = (dtpDateCotes.Value <= Date.Now.Date)
-        lbl12h.Visible = (dtpDateCotes.Value <= Date.Now.Date)
-        lbl18h.Visible = (dtpDateCotes.Value <= Date.Now.Date)
-        lbl00h.Visible = (dtpDateCotes.Value <= Date.Now.Date)
-        lblTranche.Visible = (dtpDateCotes.Value <= Date.Now.Date)
+        lbl01h.Visible = (dtpDateCotes.Value.Date <= Date.Now.Date)
+        lbl06h.Visible = (dtpDateCotes.Value.Date <= Date.Now.Date)
+        lbl12h.Visible = (dtpDateCotes.Value.Date <= Date.Now.Date)
+        lbl18h.Visible = (dtpDateCotes.Value.Date <= Date.Now.Date)
+        lbl00h.Visible = (dtpDateCotes.Value.Date <= Date.Now.Date)
+        lblTranche.Visible = (dtpDateCotes.Value.Date <= Date.Now.Date)
 
-        If dtpDateCotes.Value > Date.Now.Date Then
+        If dtpDateCotes.Value.Date > Date.Now.Date Then
 
             Dim rect As New Rectangle(xRect, yRect, 100, 50)
             ' Drawn straight onto the form rather than in Paint, so the white block lasts only
             ' until the next repaint. The Refresh in the other branch clears it when a past day or
             ' today is picked.
-            CreateGraphics.FillRectangle(Brushes.White, rect)
+            Using g As Graphics = CreateGraphics()
+                g.FillRectangle(Brushes.White, rect)
+            End Using
 
         Else
 
