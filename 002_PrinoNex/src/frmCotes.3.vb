@@ -400,6 +400,8 @@ Partial Public Class frmCotes
                         If slBasketballSelect.Count > 0 Then
                             sPathFTP &= slBasketballSelect(slBasketballSelect.GetKey(slBasketballSelect.Count - 1)).ToString
                             sFilesLocal(i) &= slBasketballSelect(slBasketballSelect.GetKey(slBasketballSelect.Count - 1)).ToString
+                        ElseIf sportCotes.ToUpper = "BASKETBALL" Then
+                            confirm1 += 1
                         End If
                     End If
                     ' True only after every basketball file has missed: two files for INT
