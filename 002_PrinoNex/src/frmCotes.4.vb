@@ -72,7 +72,7 @@ Partial Public Class frmCotes
 
             ' Today or a past date merges the latest file of each six-hour slot older than
             ' currentHour. A future date only loads the most recently written older file.
-            If dtpDateCotes.Value <= Date.Now.Date Then
+            If dtpDateCotes.Value.Date <= Date.Now.Date Then
                 ' Pour toutes les autres dates récupérer les données 
                 '   présentement affichées
                 Dim dirSurvey As New DirectoryInfo(Application.UserAppDataPath)
@@ -281,7 +281,6 @@ Partial Public Class frmCotes
             ' The header height plus the height returned for the filled rows gives the grid height
             ' used for sizing below.
             intVisibleHeight += RemplitGrid(intColonneEcartHD, blnIsTennis, sLCotes, hTableCP)
-            dgvCotes.ResumeLayout()
 
             'Replace the mouse cursor back to the default.  
             System.Windows.Forms.Cursor.Current = Cursors.Default
@@ -329,6 +328,7 @@ Partial Public Class frmCotes
             MessageBox.Show("Problème d'affichage des données du fichier des cotes.", _
                             Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
+            dgvCotes.ResumeLayout()
             ' Annuler toute sélection précédente (la funky box bleue)
             dgvCotes.ClearSelection()
         End Try
