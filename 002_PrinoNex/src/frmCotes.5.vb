@@ -334,6 +334,7 @@ Partial Public Class frmCotes
     frm.Text = "Enregistrer une Liste de Cotes sur votre ordinateur"
     frm.lblTitre.Text = "Enregistrer une Liste de Cotes sur votre ordinateur"
     Call frm.ShowDialog()
+    frm.Dispose()
     frm = Nothing
 
   End Sub
@@ -470,6 +471,7 @@ Partial Public Class frmCotes
         frm.curUser = curUser
         frm.showPanel(False)
         canExportCurrentSport = (frm.ShowDialog(Me) = DialogResult.OK)
+        frm.Dispose()
 
       End If
 
