@@ -53,7 +53,7 @@ Public Class frmMenuActualitesSports
         Dim result As String = String.Empty
         If files.Length > 0 Then
             Dim nombreAleatoire As New Random(DateTime.Now.Millisecond)
-            result = files(nombreAleatoire.Next(1, files.Length) - 1).FullName
+            result = files(nombreAleatoire.Next(0, files.Length)).FullName
             nombreAleatoire = Nothing
         End If
         Return result
