@@ -146,7 +146,11 @@ Public Class frmMesSelections
             Dim tb() As String
             ' Match is expected as "home - away". Without a hyphen, tb(1) does not exist and the
             ' load throws.
-            tb = Split(match, "-")
+            If match.Contains(" - ") Then
+                tb = Split(match, " - ")
+            Else
+                tb = Split(match, "-")
+            End If
 
             etq_1 = New Label
             etq_1.Text = tb(0).Trim
@@ -287,6 +291,10 @@ Public Class frmMesSelections
 
         ' supprimer l'element 
         Me.tbcCotesSelections.TabPages.RemoveAt(idx)
+
+        For k As Integer = idx To Me.tbcCotesSelections.TabCount - 1
+            Me.tbcCotesSelections.TabPages(k).Text = (k + 1).ToString
+        Next
 
         ' selectionner un autre element
         If idx >= 1 Then
@@ -483,6 +491,14 @@ Public Class frmMesSelections
             ' calls, so each page continues where the last one stopped.
             Dim cote As CoteSelection = mesSelections(nb)
 
+            ' A selection whose lines would pass the bottom margin moves to the next page.
+            Dim nbLignes As Integer = 1
+            If cote.bestBmk.Length > 15 Then nbLignes += 1
+            If cote.bestBmk.Length > 29 Then nbLignes += 1
+            If cpt > 0 AndAlso cpt + nbLignes > linesByPage Then
+                Exit While
+            End If
+
             ' cpt counts body lines used on this page, including the extra lines taken by a
             ' wrapped bookmaker name. Row y is top + title + one header line + cpt lines, so cpt =
             ' 1 lands just under the header band.
@@ -586,6 +602,10 @@ Public Class frmMesSelections
         ' lines included.
         e.Graphics.DrawRectangle(Pens.Black, New Rectangle(e.MarginBounds.Left, e.MarginBounds.Top + Convert.ToInt32(lineHeightTitre + fontCorps.GetHeight(e.Graphics) + fontCorps.GetHeight(e.Graphics)), e.MarginBounds.Width, Convert.ToInt32(cpt * fontCorps.GetHeight(e.Graphics))))
 
+
+        fontTitre.Dispose()
+        fontCorps.Dispose()
+        strFormat.Dispose()
 
         ' *******************************************************
         ' Pagination
