@@ -29,8 +29,8 @@ Public Class frmMessageBox
         Panel1.Height = Panel1.Height + ichenhcao
         ' Centres the icon vertically on the message.
         pcbIcon.Top = lblMessage.Top + Convert.ToInt32(lblMessage.Height / 2 - pcbIcon.Height / 2)
-        ' Width is the label's right edge plus a 28-pixel margin.
-        Me.Width = lblMessage.Left + lblMessage.Width + 28
+        ' Width is the farther right edge of the label and the shown link, plus a 28-pixel margin.
+        Me.Width = Math.Max(lblMessage.Left + lblMessage.Width, If(linktext Is Nothing, 0, lklMessage.Left + lklMessage.Width)) + 28
         Me.StartPosition = FormStartPosition.CenterScreen
         Me.Left = Convert.ToInt32(Screen.PrimaryScreen.Bounds.Width / 2 - Me.Width / 2)
         Me.Top = Convert.ToInt32(Screen.PrimaryScreen.Bounds.Height / 2 - Me.Height / 2)
