@@ -221,11 +221,12 @@ Public Class frmPronosDetails
             ' Two data rows plus the 2 px separator between them. Rows 3 and 5 show the same
             ' coteFavori, so one value is drawn across both.
             rect.Height = (.RowTemplate.Height * 2) + 2
-            e.Graphics.FillRectangle(New SolidBrush(.DefaultCellStyle.BackColor), rect)
-            Dim sf As New StringFormat()
-            sf.Alignment = sa
-            sf.LineAlignment = StringAlignment.Center
-            e.Graphics.DrawString(.Rows(idxRow).Cells(idxCol).Value.ToString, .RowHeadersDefaultCellStyle.Font, New SolidBrush(foreColor), rect, sf)
+            Using bgBrush As New SolidBrush(.DefaultCellStyle.BackColor), fgBrush As New SolidBrush(foreColor), sf As New StringFormat()
+                e.Graphics.FillRectangle(bgBrush, rect)
+                sf.Alignment = sa
+                sf.LineAlignment = StringAlignment.Center
+                e.Graphics.DrawString(.Rows(idxRow).Cells(idxCol).Value.ToString, .RowHeadersDefaultCellStyle.Font, fgBrush, rect, sf)
+            End Using
         End With
     End Sub
 
