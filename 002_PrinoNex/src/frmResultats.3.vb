@@ -94,6 +94,7 @@ Partial Public Class frmResultats
 
         ' The form is modal, so the export finishes before this method returns.
         f.ShowDialog()
+        f.Dispose()
         f = Nothing
     End Sub
 
