@@ -98,6 +98,8 @@ Public Class ucCommissionBookmaker
             If My.Application.Culture.NumberFormat.NumberDecimalSeparator = "," Then
                 If strValeur.Contains(",") Then strValeur = "a"
                 strValeur = Replace(strValeur, ".", ",")
+            ElseIf strValeur.Contains(",") Then
+                strValeur = "a"
             End If
 
             myValeurCsv = Convert.ToDouble(strValeur)
