@@ -158,6 +158,7 @@ e.ColumnIndex = dgvCotes.Columns("colAO2").Index) Then
             Next
             frmSel.nouvelleSelection = New CoteSelection(dgvTitles.Columns(0).HeaderText, dgvCotes.Rows(e.RowIndex).Cells(1).Value.ToString(), dgvCotes.Rows(i).Cells(2).Value.ToString(), dgvCotes.Rows(e.RowIndex).Cells(2).Value.ToString(), cote, dgvCotes.Rows(e.RowIndex).Cells(e.ColumnIndex).Value.ToString(), sTypePari, blTempId)
             frmSel.ShowDialog(Me)
+            frmSel.Dispose()
             frmSel = Nothing
         Else
             ' A click on a header row sorts by that column. A click anywhere else only clears the

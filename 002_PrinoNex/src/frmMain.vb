@@ -87,10 +87,11 @@ Public Class frmMain
         Dim annee As String = nudAnnee.Value.ToString("0000")
         ' International reports need the location attestation, as the daily lists do.
         If rbtINT.Checked AndAlso Not (My.Settings.InternationalLocationAttestation AndAlso My.Settings.SaveInternationalLocationAttestation) Then
-            Dim frmCheckInt As New frmCheck
-            frmCheckInt.curUser = curUser
-            frmCheckInt.showPanel(False)
-            If frmCheckInt.ShowDialog(Me) <> DialogResult.OK Then Exit Sub
+            Using frmCheckInt As New frmCheck
+                frmCheckInt.curUser = curUser
+                frmCheckInt.showPanel(False)
+                If frmCheckInt.ShowDialog(Me) <> DialogResult.OK Then Exit Sub
+            End Using
         End If
         Select Case cboRapport.SelectedIndex
             Case 0 'Surebets

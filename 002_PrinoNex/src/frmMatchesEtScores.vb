@@ -331,6 +331,7 @@ Public Class frmMatchesEtScores
         formExportExcel.NomFichier = String.Format(Me.currentSport & " {0:00}-{1:00}-{2:0000}", Me.dtpDateMatches.Value.Day, Me.dtpDateMatches.Value.Month, Me.dtpDateMatches.Value.Year)
         formExportExcel.DonneesExport = sb
         formExportExcel.ShowDialog()
+        formExportExcel.Dispose()
         formExportExcel = Nothing
     End Sub
 

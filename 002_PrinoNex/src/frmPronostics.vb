@@ -327,6 +327,7 @@ Public Class frmPronostics
         fEnregExcel.Text = "Enregistrer une Liste de Pronostics sur votre ordinateur"
         fEnregExcel.lblTitre.Text = "Enregistrer une Liste de Pronostics sur votre ordinateur"
         fEnregExcel.ShowDialog()
+        fEnregExcel.Dispose()
 
         fEnregExcel = Nothing
     End Sub
@@ -410,6 +411,7 @@ Public Class frmPronostics
                     frmCheckInt.showPanel(False)
 
                     check = (frmCheckInt.ShowDialog(Me) = DialogResult.OK)
+                    frmCheckInt.Dispose()
                 End If
             End If
 
