@@ -673,11 +673,12 @@ Public Class frmCotesDetails
         Dim myrect As Rectangle = .GetCellDisplayRectangle(0, .RowCount - 3, True)
         myrect.Width = .Width - 2
         myrect.Height = .RowTemplate.Height
-        e.Graphics.FillRectangle(New SolidBrush(SystemColors.ControlLightLight), myrect)
-        Dim sf As New StringFormat
-        sf.Alignment = StringAlignment.Center
-        sf.LineAlignment = StringAlignment.Center
-        e.Graphics.DrawString(.Rows(.RowCount - 3).Cells(0).Value.ToString, .RowHeadersDefaultCellStyle.Font, New SolidBrush(.Rows(.RowCount - 3).Cells(0).Style.ForeColor), myrect, sf)
+        Using bgBrush As New SolidBrush(SystemColors.ControlLightLight), fgBrush As New SolidBrush(.Rows(.RowCount - 3).Cells(0).Style.ForeColor), sf As New StringFormat
+          e.Graphics.FillRectangle(bgBrush, myrect)
+          sf.Alignment = StringAlignment.Center
+          sf.LineAlignment = StringAlignment.Center
+          e.Graphics.DrawString(.Rows(.RowCount - 3).Cells(0).Value.ToString, .RowHeadersDefaultCellStyle.Font, fgBrush, myrect, sf)
+        End Using
       End If
     End With
   End Sub
@@ -690,11 +691,12 @@ Public Class frmCotesDetails
       Dim myrect As Rectangle = .GetCellDisplayRectangle(idxCol, idxRow, True)
       myrect.Width = .Columns(idxCol).Width
       myrect.Height = (.RowTemplate.Height * 2) + 2
-      e.Graphics.FillRectangle(New SolidBrush(.DefaultCellStyle.BackColor), myrect)
-      Dim sf As New StringFormat
-      sf.Alignment = sa
-      sf.LineAlignment = StringAlignment.Center
-      e.Graphics.DrawString(.Rows(idxRow).Cells(idxCol).Value.ToString, .RowHeadersDefaultCellStyle.Font, New SolidBrush(foreColor), myrect, sf)
+      Using bgBrush As New SolidBrush(.DefaultCellStyle.BackColor), fgBrush As New SolidBrush(foreColor), sf As New StringFormat
+        e.Graphics.FillRectangle(bgBrush, myrect)
+        sf.Alignment = sa
+        sf.LineAlignment = StringAlignment.Center
+        e.Graphics.DrawString(.Rows(idxRow).Cells(idxCol).Value.ToString, .RowHeadersDefaultCellStyle.Font, fgBrush, myrect, sf)
+      End Using
     End With
   End Sub
 

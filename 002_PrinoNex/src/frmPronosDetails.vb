@@ -203,11 +203,12 @@ Public Class frmPronosDetails
                 Dim rect As Rectangle = .GetCellDisplayRectangle(0, .RowCount - 3, True)
                 rect.Width = .Width - 2
                 rect.Height = .RowTemplate.Height - 2
-                e.Graphics.FillRectangle(New SolidBrush(SystemColors.ControlLightLight), rect)
-                Dim sf As New StringFormat()
-                sf.Alignment = StringAlignment.Center
-                sf.LineAlignment = StringAlignment.Center
-                e.Graphics.DrawString(.Rows(.RowCount - 3).Cells(0).Value.ToString, .RowHeadersDefaultCellStyle.Font, New SolidBrush(.Rows(.RowCount - 3).Cells(0).Style.ForeColor), rect, sf)
+                Using bgBrush As New SolidBrush(SystemColors.ControlLightLight), fgBrush As New SolidBrush(.Rows(.RowCount - 3).Cells(0).Style.ForeColor), sf As New StringFormat()
+                    e.Graphics.FillRectangle(bgBrush, rect)
+                    sf.Alignment = StringAlignment.Center
+                    sf.LineAlignment = StringAlignment.Center
+                    e.Graphics.DrawString(.Rows(.RowCount - 3).Cells(0).Value.ToString, .RowHeadersDefaultCellStyle.Font, fgBrush, rect, sf)
+                End Using
             End With
         End If
 
