@@ -492,6 +492,8 @@ Public Class ucCalculateur
                strTXT = Chr(97)
             End If
             strTXT = Replace(strTXT, ".", ",")
+         ElseIf strTXT.Contains(",") Then
+            strTXT = Chr(97)
          End If
 
          Dim dblNombre As Double = Convert.ToDouble(strTXT)

@@ -167,6 +167,8 @@ Public Class ucMiniRisque
                 ' accepted, then converted. For example, "1.5" passes as 1,5 while "1,5" fails.
                 If strTexte.Contains(",") Then : strTexte = "a" : End If
                 strTexte = Replace(strTexte, ".", ",")
+            ElseIf strTexte.Contains(",") Then
+                strTexte = "a"
             End If
             Dim Test As Double = Convert.ToDouble(strTexte)
             Return False

@@ -128,6 +128,8 @@ Public Class ucValuebet
 				' becomes "1,85", but "1,85" typed as is gets rejected.
 				If (strTexte.Contains(",")) Then strTexte = "a"
 				strTexte = Replace(strTexte, ".", ",")
+			ElseIf strTexte.Contains(",") Then
+				strTexte = "a"
 			End If
 			' The value is discarded; only whether the conversion throws matters.
 			Dim dblTemp As Double = Convert.ToDouble(strTexte)
