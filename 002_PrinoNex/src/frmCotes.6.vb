@@ -337,7 +337,7 @@ e.ColumnIndex = dgvCotes.Columns("colAO2").Index) Then
     Private Sub frmCotes_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles MyBase.Paint
         ' The clock is not drawn in blnRM mode, or for dates after today.
         If blnRM Then Return
-        If dtpDateCotes.Value <= Date.Now.Date Then
+        If dtpDateCotes.Value.Date <= Date.Now.Date Then
             Dim bounds As New Rectangle(xRect, yRect, 100, 50)
             Dim g As Graphics = e.Graphics
             g.SmoothingMode = SmoothingMode.AntiAlias
@@ -363,7 +363,7 @@ e.ColumnIndex = dgvCotes.Columns("colAO2").Index) Then
     End Sub
 
     Private Sub frmCotes_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseClick
-        If dtpDateCotes.Value <= Date.Now.Date Then
+        If dtpDateCotes.Value.Date <= Date.Now.Date Then
             ' Clicks in the lower half (0° to 180°) never match a slice, so they change nothing.
             If PieSliceContainsPoint(e.Location, xRect, yRect, 100, 50, 180, 30) Then 'Si je suis dans l'horloge et dans 00-06
                 DisplayLabelHour(lbl01h)
