@@ -246,7 +246,6 @@ Public Class frmMatchesEtScores
                         ' height the grid needs to show every row.
                         intNewHeight += .RowTemplate.Height 'Check the height of datagrid
                     Loop Until reader.EndOfStream()
-                    .ResumeLayout()
                     .Visible = True
                     Me.Refresh()
                 End With
@@ -277,6 +276,8 @@ Public Class frmMatchesEtScores
             Me.lblNbMatchs.Visible = True
         Catch Ex As Exception
             MessageBox.Show("Problème d'affichage des données du fichier des matchs.", Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Stop)
+        Finally
+            Me.dgvMatchesEtScores.ResumeLayout()
         End Try
 
 

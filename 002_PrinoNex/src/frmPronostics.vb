@@ -260,8 +260,6 @@ Public Class frmPronostics
                 End With
             End Using
 
-            dgvPronostics.ResumeLayout()
-
             Cursor.Current = Cursors.Default
 
             ' Height of the title bar and borders, which the client area does not include.
@@ -287,6 +285,7 @@ Public Class frmPronostics
             Cursor.Current = Cursors.Default
             MessageBox.Show("Problème d'affichage des données du fichier des pronostics.", Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
+            dgvPronostics.ResumeLayout()
             dgvPronostics.ClearSelection()
         End Try
 

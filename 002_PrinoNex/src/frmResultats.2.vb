@@ -372,7 +372,6 @@ Partial Public Class frmResultats
                     Loop While Not readerFichier.EndOfStream
                 End With
             End Using
-            dgvResultats.ResumeLayout()
             'changer le cursor.
             System.Windows.Forms.Cursor.Current = oldCursor
 
@@ -586,7 +585,9 @@ Partial Public Class frmResultats
             MessageBox.Show("Problème d'affichage des résultats.", Me.Text, _
             MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
-            ' Runs on success and on failure, so no cell starts out selected.
+            ' Runs on success and on failure, so the layout resumes and no cell starts out
+            ' selected.
+            dgvResultats.ResumeLayout()
             dgvResultats.ClearSelection()
         End Try
     End Sub
