@@ -117,7 +117,7 @@ Partial Public Class frmCotes
 
         Catch ex As Exception
             If cancelBgw Then Exit Sub
-            clsMessageBox.show(" DrataFen ne peut pas télécharger les données." & Environment.NewLine & _
+            e.Result = (" DrataFen ne peut pas télécharger les données." & Environment.NewLine & _
                                "Ce problème peut avoir différentes causes, notamment :" & Environment.NewLine & _
                                " - La connexion Internet a été momentanément perdue." & Environment.NewLine & _
                                " - Vous n'avez pas de connexion Internet." & Environment.NewLine & _
@@ -130,6 +130,8 @@ Partial Public Class frmCotes
     End Sub
 
     Private Sub bgw_RunWorkerCompleted(ByVal sender As System.Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles bgw.RunWorkerCompleted
+        ' The failed download's message is shown here, on the window's thread.
+        If e.Result IsNot Nothing Then clsMessageBox.show(e.Result.ToString)
         ' On charge ensuite les données du Rapport Mensuel
         If Not cancelBgw Then
             ' This reads nomFichierRM, which DoWork wrote. The completed event is raised only

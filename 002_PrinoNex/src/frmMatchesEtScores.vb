@@ -607,7 +607,7 @@ Public Class frmMatchesEtScores
         Catch exp As Exception
             ' When the form has closed, the worker was disposed, and no message is shown.
             If Me.cancelBgw Then Exit Sub
-            clsMessageBox.show(" DrataFen ne peut pas télécharger les données." _
+            e.Result = (" DrataFen ne peut pas télécharger les données." _
                                          & Environment.NewLine _
                                          & "Ce problème peut avoir différentes causes, notamment :" _
                                          & Environment.NewLine _
@@ -625,6 +625,8 @@ Public Class frmMatchesEtScores
     ''' Loads the downloaded file with the monthly-mode field offsets.
     ''' </summary>
     Private Sub bgw_RunWorkerCompleted(ByVal sender As System.Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles bgw.RunWorkerCompleted
+        ' The failed download's message is shown here, on the window's thread.
+        If e.Result IsNot Nothing Then clsMessageBox.show(e.Result.ToString)
         Me.tmrRM.Stop()
         If Not Me.cancelBgw Then Me.AfficheDonnees(Application.UserAppDataPath & "\" & Me.nomFichierRM, True)
         Me.lblChargement.Visible = False

@@ -715,7 +715,7 @@ Public Class frmPronostics
             ' No message is shown if the worker was disposed or already cancelled. Setting
             ' cancelBgw makes RunWorkerCompleted skip the display.
             If cancelBgw Then Exit Sub
-            clsMessageBox.show(" DrataFen ne peut pas télécharger les données." & Environment.NewLine & _
+            e.Result = (" DrataFen ne peut pas télécharger les données." & Environment.NewLine & _
                                "Ce problème peut avoir différentes causes, notamment :" & Environment.NewLine & _
                                " - La connexion Internet a été momentanément perdue." & Environment.NewLine & _
                                " - Vous n'avez pas de connexion Internet." & Environment.NewLine & _
@@ -737,6 +737,8 @@ Public Class frmPronostics
     End Sub
 
     Private Sub bgw_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles bgw.RunWorkerCompleted
+        ' The failed download's message is shown here, on the window's thread.
+        If e.Result IsNot Nothing Then clsMessageBox.show(e.Result.ToString)
         If Not cancelBgw Then AfficheDonnees(Application.UserAppDataPath & "\" & nomFichierRM, True)
         tmrRM.Stop()
         lblChargement.Visible = False
