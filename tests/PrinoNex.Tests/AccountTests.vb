@@ -34,6 +34,9 @@ Public Class AccountTests
             Assert.True(frm.identification)
         End Using
         Assert.False(File.Exists(uinfos))
+
+        ' A login holding "+" reaches the server as typed.
+        Assert.True(New clsUser With {.userLogin = "j.dupont+pn@mail.example", .userPassword = "motdepasse"}.Connect())
     End Sub
 
     <Fact>

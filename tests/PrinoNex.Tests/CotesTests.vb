@@ -201,6 +201,25 @@ Public Class CotesTests
     End Sub
 
     <Fact>
+    Public Sub Selections_ShowAHyphenatedTeamWhole_AndAreRenumberedAfterADeletion()
+        File.Delete(Path.Combine(Application.UserAppDataPath, "ms.xml"))
+        For Each match As String In {"Paris Saint-Germain - Brest", "Caen - Metz"}
+            Using frm As New frmMesSelections With {.nouvelleSelection = New CoteSelection("05/12/2026", "19:00", "Ligue 1", match, typeCote.cote1, "1.45", "1.50", "WINAMAX")}
+                frm.Show()
+                frm.Close()
+            End Using
+        Next
+        Using frm As New frmMesSelections
+            frm.Show()
+            Assert.Contains("|Paris Saint-Germain|-|Brest|", String.Join("|", frm.tbcCotesSelections.TabPages(0).Controls.OfType(Of Label).Select(Function(l) l.Text)))
+            frm.tbcCotesSelections.SelectedIndex = 0
+            frm.btnSupprimer.PerformClick()
+            Assert.Equal("1", frm.tbcCotesSelections.TabPages(0).Text)
+        End Using
+        File.Delete(Path.Combine(Application.UserAppDataPath, "ms.xml"))
+    End Sub
+
+    <Fact>
     Public Sub AfterTheTrial_PastOddsLoadAndTodaysAreRefused()
         Using frm As frmCotes = Ouvre(), drv As New ModalDriver
             PrinoNex.My.MySettings.Default.DateInstall = Date.Today.AddDays(-31)

@@ -105,6 +105,13 @@ Public Class StatistiquesTests
             clicSurG()
             Assert.Equal("", points(0).CustomProperties)
 
+            ' 6 December, category A: one refund, no winner and no loser.
+            Charge(frm, frm.lblFootball, New Date(2026, 12, 6), New Date(2026, 12, 6))
+            Souris(frm.lblNomCat1, "OnMouseClick")
+            ch = frm.pnlChart.Controls.OfType(Of dordaTo.dordaToPie).Single().Controls(0)
+            points = ch.Series(0).Points
+            Assert.Equal({"Gagnants 0%", "Perdants 0%", "Global 100%"}, Enumerable.Range(0, CInt(points.Count)).Select(Function(i) points(i).LegendText & " " & points(i).Label))
+
             ' Double chance has no Global slice. Category A: 4 G, 3 P.
             frm.rbtDC.Checked = True
             Charge(frm, frm.lblFootball, New Date(2026, 12, 1), New Date(2026, 12, 7))
