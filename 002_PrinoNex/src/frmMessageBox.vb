@@ -15,18 +15,18 @@ Public Class frmMessageBox
 
         ' The AutoSize label grows when Text is set, so the before and after heights give the
         ' growth the form and panel must add.
-        Dim ichenhcao As Integer = lblMessage.Height
+        Dim hauteurAjoutee As Integer = lblMessage.Height
         lblMessage.Text = message
-        ichenhcao = lblMessage.Height - ichenhcao
+        hauteurAjoutee = lblMessage.Height - hauteurAjoutee
         If Not linktext Is Nothing Then
             lklMessage.Visible = True
             lklMessage.Text = linktext
             ' The link sits right under the message, and its height adds to that growth.
             lklMessage.Top = lblMessage.Top + lblMessage.Height
-            ichenhcao = ichenhcao + lklMessage.Height
+            hauteurAjoutee = hauteurAjoutee + lklMessage.Height
         End If
-        Me.Height = Me.Height + ichenhcao
-        Panel1.Height = Panel1.Height + ichenhcao
+        Me.Height = Me.Height + hauteurAjoutee
+        Panel1.Height = Panel1.Height + hauteurAjoutee
         ' Centres the icon vertically on the message.
         pcbIcon.Top = lblMessage.Top + Convert.ToInt32(lblMessage.Height / 2 - pcbIcon.Height / 2)
         ' Width is the farther right edge of the label and the shown link, plus a 28-pixel margin.
