@@ -94,7 +94,7 @@ Partial Public Class frmCotes
 
             If My.Computer.Network.IsAvailable = True Then
                 ' Index 0 holds the month and index 1 the year, in the order AfficheRM packs them.
-                Dim realSport As String = CType(e.Argument, String())(0)
+                Dim moisRM As String = CType(e.Argument, String())(0)
                 Dim anneeRM As String = CType(e.Argument, String())(1)
 
                 Dim ftpRM As String = "ftp://" & My.Settings.ServeurFtpC
@@ -106,7 +106,7 @@ Partial Public Class frmCotes
                 End If
                 ' The file name is the year string followed by the month string, exactly as
                 ' passed. Any zero padding of the month must come from the caller.
-                nomFichierRM = "surebet_rm_" & anneeRM & realSport & ".txt"
+                nomFichierRM = "surebet_rm_" & anneeRM & moisRM & ".txt"
 
                 clsDataFiles.GetFTPFile(ftpRM, My.Settings.UserFtpC, My.Settings.PwdFtpC, nomFichierRM, Application.UserAppDataPath & "\" & nomFichierRM)
             Else
