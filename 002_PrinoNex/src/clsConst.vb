@@ -176,9 +176,9 @@ Public Class clsConst
                         If Environment.OSVersion.Platform = PlatformID.Win32Windows Then
                             setupFileName = "PrinoNex_setupW98.exe"
                         End If
-                        clsMessageBox.showMessage("2", "http://files.example/software/prinonex/" + setupFileName)
+                        clsMessageBox.showMessage(clsMessageBox.msgNewVersion, "http://files.example/software/prinonex/" + setupFileName)
                     ElseIf buttonTest Then
-                        clsMessageBox.showMessage("3", "")
+                        clsMessageBox.showMessage(clsMessageBox.msgVersion, "")
                     End If
                 End If
             Catch ex As Exception

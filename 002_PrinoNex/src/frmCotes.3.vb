@@ -433,14 +433,14 @@ Partial Public Class frmCotes
                     bOK = False
                     Cursor.Current = Cursors.Default
                     ' After an error the loop goes on with the next file.
-                    clsMessageBox.showMessage("1", "")
+                    clsMessageBox.showMessage(clsMessageBox.msgDownloadProblem, "")
 
                 End Try
             Else
                 lblChargement.Visible = False
                 bOK = False
                 Cursor.Current = Cursors.Default
-                clsMessageBox.showMessage("0")
+                clsMessageBox.showMessage(clsMessageBox.msgConnectionProblem)
             End If
 
         Next i

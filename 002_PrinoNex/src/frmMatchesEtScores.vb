@@ -107,12 +107,12 @@ Public Class frmMatchesEtScores
             Catch exp As Exception
                 Cursor.Current = Cursors.Default
                 Me.lblChargement.Visible = False
-                Call clsMessageBox.showMessage("1", "")
+                Call clsMessageBox.showMessage(clsMessageBox.msgDownloadProblem, "")
             End Try
         Else
             Cursor.Current = Cursors.Default
             Me.lblChargement.Visible = False
-            Call clsMessageBox.showMessage("0", "")
+            Call clsMessageBox.showMessage(clsMessageBox.msgConnectionProblem, "")
         End If
 
 

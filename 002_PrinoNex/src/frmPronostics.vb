@@ -114,13 +114,13 @@ Public Class frmPronostics
                 lblChargement.Visible = False
                 ok = False
                 Cursor.Current = Cursors.Default
-                clsMessageBox.showMessage("1", "")
+                clsMessageBox.showMessage(clsMessageBox.msgDownloadProblem, "")
             End Try
         Else
             lblChargement.Visible = False
             ok = False
             Cursor.Current = Cursors.Default
-            clsMessageBox.showMessage("0", "")
+            clsMessageBox.showMessage(clsMessageBox.msgConnectionProblem, "")
         End If
 
 
