@@ -1,6 +1,6 @@
 ' Stand-in for the framework's charting assembly (System.Windows.Forms.DataVisualization), for Mono only:
 ' Mono's own one throws NotImplementedException. It holds only the types and members that
-' 001_dordaTo/src/dordaToPie.vb uses. The chart draws its first series as a flat pie (3D settings
+' dordaTo/src/dordaToPie.vb uses. The chart draws its first series as a flat pie (3D settings
 ' are kept, not drawn), the titles above the chart area and the legend on its right. HitTest uses
 ' the geometry of the last paint.
 

@@ -1,6 +1,6 @@
 ' Stand-in for the framework's charting assembly (System.Windows.Forms.DataVisualization), for Mono only:
 ' Mono's own one throws NotImplementedException. It holds only the types and members that
-' 001_dordaTo/src/dordaToPie.vb uses. The drawing and the hit test are in Chart.vb.
+' dordaTo/src/dordaToPie.vb uses. The drawing and the hit test are in Chart.vb.
 
 Namespace System.Windows.Forms.DataVisualization.Charting
 
