@@ -141,10 +141,10 @@ Public Class frmCompte
     End Sub
     Private Sub frmCompte_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Me.Paint
         e.Graphics.SmoothingMode = SmoothingMode.AntiAlias
-        Using pnConnecter As New Pen(Color.Gold, 2), pnInscription As New Pen(Color.Gold, 2), bmpCouple As New Bitmap(My.Resources.couple_sans_fond)
+        Using goldPen As New Pen(Color.Gold, 2), bmpCouple As New Bitmap(My.Resources.couple_sans_fond)
             ' This geometry must stay identical to the regions built in Load.
-            DrawRoundedRectangle(e.Graphics, pnConnecter, lblSeconnecter.Left - 16, lblSeconnecter.Top - 6, lblSeconnecter.Width + 32, lblInscription.Height + 10, 10, Color.WhiteSmoke, Color.Gold)
-            DrawRoundedRectangle(e.Graphics, pnInscription, lblInscription.Left - 6, lblInscription.Top - 6, lblInscription.Width + 12, lblInscription.Height + 10, 10, Color.WhiteSmoke, Color.Gold)
+            DrawRoundedRectangle(e.Graphics, goldPen, lblSeconnecter.Left - 16, lblSeconnecter.Top - 6, lblSeconnecter.Width + 32, lblInscription.Height + 10, 10, Color.WhiteSmoke, Color.Gold)
+            DrawRoundedRectangle(e.Graphics, goldPen, lblInscription.Left - 6, lblInscription.Top - 6, lblInscription.Width + 12, lblInscription.Height + 10, 10, Color.WhiteSmoke, Color.Gold)
             e.Graphics.DrawImageUnscaled(bmpCouple, pcbCouple.Left, pcbCouple.Top)
         End Using
     End Sub
