@@ -407,10 +407,10 @@ Public Class frmCotesDetails
               Exit For
             End If
           Next
-          Dim idxMax As Integer = arrCotesDetail.GetUpperBound(0)
-          Dim idxMaxPrec As Integer = arrCotesDetailPrec.GetUpperBound(0)
+          Dim idxMax As Integer = arrCotesDetail.Length
+          Dim idxMaxPrec As Integer = arrCotesDetailPrec.Length
           ' When the home/away block follows, its marker ends the over/under records; otherwise
-          ' they run to the end of the array.
+          ' they run to the end of the array, as if a marker followed its last field.
           If Me.blnCotesHomeAway Then
             For i = idxOverUnder To arrCotesDetail.GetUpperBound(0)
               If arrCotesDetail(i).ToUpper = "HOMEAWAY" Then
@@ -667,9 +667,9 @@ Public Class frmCotesDetails
 
   Private Sub dgvCotesDetails_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles dgvCotesDetails.Paint
     With dgvCotesDetails
-      ' AddEmpty leaves the message in the third-last row, so the grid needs at least three rows.
+      ' AddEmpty leaves the message in the third-last row; a grid with fewer rows has none.
       ' The message is redrawn centred across the full width.
-      If .Rows(.RowCount - 3).Cells(0).Value.ToString = "- Pas de cotation actuellement disponible pour ce pari -" Then
+      If .RowCount >= 3 AndAlso .Rows(.RowCount - 3).Cells(0).Value.ToString = "- Pas de cotation actuellement disponible pour ce pari -" Then
         Dim myrect As Rectangle = .GetCellDisplayRectangle(0, .RowCount - 3, True)
         myrect.Width = .Width - 2
         myrect.Height = .RowTemplate.Height
