@@ -277,6 +277,7 @@ Public Class frmMatchesEtScores
         Catch Ex As Exception
             MessageBox.Show("Problème d'affichage des données du fichier des matchs.", Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Stop)
         Finally
+            Me.dgvMatchesEtScores.Visible = True
             Me.dgvMatchesEtScores.ResumeLayout()
         End Try
 

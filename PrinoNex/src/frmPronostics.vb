@@ -285,6 +285,7 @@ Public Class frmPronostics
             Cursor.Current = Cursors.Default
             MessageBox.Show("Problème d'affichage des données du fichier des pronostics.", Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
+            dgvPronostics.Visible = True
             dgvPronostics.ResumeLayout()
             dgvPronostics.ClearSelection()
         End Try

@@ -60,13 +60,20 @@ Public Class MatchesEtScoresTests
     End Sub
 
     <Fact>
-    Public Sub DayWithoutFile_SaysSoAndLeavesTheGridEmpty()
+    Public Sub DayWithoutFileOrWithAnEmptyOne_SaysSoAndLeavesTheGridEmpty()
         Using frm = Ouvre(New Date(2026, 11, 20)), drv As New ModalDriver
             drv.OnMessageBox()
             Clique(frm.lblFootball)
             Assert.Equal({"MessageBoxForm"}, drv.Seen)
             Assert.Equal(0, frm.dgvMatchesEtScores.RowCount)
             Assert.False(frm.lblChargement.Visible)
+
+            ' 7 December: an empty file. The error is shown and the grid shows again, empty.
+            frm.dtpDateMatches.Value = New Date(2026, 12, 7)
+            drv.OnMessageBox()
+            Clique(frm.lblFootball)
+            Assert.Equal({"MessageBoxForm", "MessageBoxForm"}, drv.Seen)
+            Assert.True(frm.dgvMatchesEtScores.Visible)
         End Using
     End Sub
 

@@ -47,6 +47,13 @@ Public Class PronosticsTests
             Assert.Equal({"MessageBoxForm"}, drv.Seen)
             Assert.Equal(0, frm.dgvPronostics.RowCount)
             Assert.False(frm.btnResultats.Enabled)
+
+            ' 8 December: an empty file. The error is shown and the grid shows again, empty.
+            frm.dtpDatePronostics.Value = New Date(2026, 12, 8)
+            drv.OnMessageBox()
+            ModalDriver.Click(frm.lblFootball)
+            Assert.Equal({"MessageBoxForm", "MessageBoxForm"}, drv.Seen)
+            Assert.True(frm.dgvPronostics.Visible)
         End Using
     End Sub
 
